@@ -1,0 +1,9 @@
+Option Strict On
+
+Partial Public Class TermA
+    Inherits System.Windows.Forms.Form
+
+#Region "Windows Form Designer generated code "
+#End Region
+
+End Class

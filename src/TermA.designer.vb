@@ -1,0 +1,52 @@
+Partial Class TermA
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnXText As System.Windows.Forms.Button
+    Friend WithEvents btnSoccerSlip As System.Windows.Forms.Button
+    Friend WithEvents labBalanceATG As System.Windows.Forms.Label
+    Friend WithEvents NetResize1 As Softgroup.NetResize.NetResize
+    Friend WithEvents bRace25 As System.Windows.Forms.Button
+    Friend WithEvents bRace24 As System.Windows.Forms.Button
+    Friend WithEvents bRace23 As System.Windows.Forms.Button
+    Friend WithEvents bRace22 As System.Windows.Forms.Button
+    Friend WithEvents bRace21 As System.Windows.Forms.Button
+    Friend WithEvents btnSport5 As System.Windows.Forms.Button
+    Friend WithEvents btnTech As System.Windows.Forms.Button
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents d10 As System.Windows.Forms.Button
+    Friend WithEvents d11 As System.Windows.Forms.Button
+    Friend WithEvents d12 As System.Windows.Forms.Button
+    Friend WithEvents btnBackupBet As System.Windows.Forms.Button
+    Friend WithEvents LabRace As System.Windows.Forms.Label
+    Friend WithEvents labLegs As System.Windows.Forms.Label
+    Friend WithEvents lstPoolTotals As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents T5 As System.Windows.Forms.Button
+    Friend WithEvents b41 As System.Windows.Forms.Button
+    Friend WithEvents T4 As System.Windows.Forms.Button
+    Friend WithEvents T3 As System.Windows.Forms.Button
+    Friend WithEvents T2 As System.Windows.Forms.Button
+    Friend WithEvents T1 As System.Windows.Forms.Button
+    Friend WithEvents bPlus As System.Windows.Forms.Button
+    Friend WithEvents b40 As System.Windows.Forms.Button
+    Friend WithEvents b39 As System.Windows.Forms.Button
+    Friend WithEvents b38 As System.Windows.Forms.Button
+    Friend WithEvents b37 As System.Windows.Forms.Button
+    Friend WithEvents b33 As System.Windows.Forms.Button
+    Friend WithEvents b32 As System.Windows.Forms.Button
+    Friend WithEvents b31 As System.Windows.Forms.Button
+    Friend WithEvents b35 As System.Windows.Forms.Button
+    Friend WithEvents labBetText As System.Windows.Forms.Label
+    Friend WithEvents b36 As System.Windows.Forms.Button
+    Friend WithEvents b34 As System.Windows.Forms.Button
+    Friend WithEvents b30 As System.Windows.Forms.Button
+    Friend WithEvents b29 As System.Windows.Forms.Button
+    Friend WithEvents b28 As System.Windows.Forms.Button
+    Friend WithEvents b27 As System.Windows.Forms.Button
+    Friend WithEvents b26 As System.Windows.Forms.Button
+    Friend WithEvents b25 As System.Windows.Forms.Button
+    Friend WithEvents b24 As System.Windows.Forms.Button
+    Friend WithEvents b23 As System.Windows.Forms.Button
+End Class
