@@ -2183,7 +2183,7 @@ Partial Public Class PrintReport
 
         vs = wsd.GetVoucherReport(t.org, t.grp, lid, sdt, edt)
 
-        If vx.exm <> "success" Or vs.nov = 0 Then
+        If vs.exm <> "success" Or vs.nov = 0 Then
             ans = Qa.Answer("NO VOUCHERS RETURNED!", Qax.Presets.onlyOK, "MESSAGE", 600, 20, 408, 496)
             Exit Sub
         End If

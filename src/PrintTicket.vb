@@ -332,7 +332,7 @@ Public Class PrintTicket
     ''' the same |\ format as the manual ticket. They are then at hand if the ticket cannot be
     ''' printed.
     ''' </summary>
-    Public Sub j(ByVal r As BetReply)
+    Public Sub PrintBetTicket(ByVal r As BetReply)
         Cursor.Current = Cursors.WaitCursor
         Dim w As String = String.Empty
         doc = New PrintDocument

@@ -1,6 +1,7 @@
 Option Strict On
 Option Explicit On
 Option Infer On
+Namespace MeldeVik
 ''' <summary>
 ''' Plain public fields with no checks; mei stays Nothing until assigned, so test it before
 ''' indexing.
@@ -45,3 +46,4 @@ Public Class SoccerResults
         End Class
     End Class
 End Class
+End Namespace

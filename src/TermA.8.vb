@@ -659,7 +659,7 @@ Partial Public Class TermA
                 End If
                 ' Terminals of type "W" never print tickets or receipts.
                 If Not t.typ.ToUpper = "W" Then
-                    pntTicket.j(s)
+                    pntTicket.PrintBetTicket(s)
                 End If
             Else
                 Dim a As String = "NO BET|" + s.trk + "|Race " + s.rac.ToString + "||" + s.exm

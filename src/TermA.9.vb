@@ -291,7 +291,7 @@ Partial Public Class TermA
     ''' Timer-driven refresh. The first cycle (interval under 40000) removes the loading control and
     ''' fetches balance and tracks; later cycles refresh tracks and the races of the selected track.
     ''' </summary>
-    Private Sub GetCycleRecords()
+    Private Sub GetCycleRecords() Handles GDtimerA.Tick
         ' Green balance label shows a refresh is in progress; DoEvents lets it paint before the
         ' blocking web calls.
         labBalance.BackColor = Color.Green

@@ -49,7 +49,7 @@ Module modMain
     'program wide shared variables
     Public wsd As New Service1
     Public VidList As New VideoList
-    Public t As New Terminal, bt As New MeldeVik.betinfo, ba As New balance, pi As New poolinfo 'byref objects
+    Public t As New MeldeVik.Terminal, bt As New MeldeVik.betinfo, ba As New balance, pi As New poolinfo 'byref objects
     Public lid As Int64 = 0, ldd As Int64 = 0, cmy As String = String.Empty, pay As Double = 0, rfd As Double = 0, ldx As Int64 = 0 'other vars
     Public vns As String = String.Empty, cdt As String = String.Empty, ctm As String = String.Empty, sdx As Int32 = 0 'ven,
     Public spt As String = " ", tdx As Integer = 0, rdx As Integer = 0, crx As Integer = 0, tid As String = String.Empty, trk As String = String.Empty, nat As String = String.Empty 'crx is rdx when racedom is per race
@@ -266,7 +266,7 @@ Module modMain
             VidList.vid(vd).url = VidList.vid(vd).url.Replace("*", "&")
         Next
 
-        Application.Run(New TermA)
+        Application.Run(My.Forms.TermA)
     End Sub
     Public Sub PlaySimpleSound()
         Try
