@@ -390,7 +390,7 @@ Public Class PrintTicket
     End Sub
     ''' <summary>
     ''' Lays out the bet ticket in points, centred on x = 100. Errors are caught here and raise
-    ''' PRINT TICKET ERROR. They do not reach the manual-ticket Catch in j.
+    ''' PRINT TICKET ERROR. They do not reach the manual-ticket Catch in PrintBetTicket.
     ''' </summary>
     Private Sub Doc_PrintTicket(ByVal sender As Object, ByVal e As Printing.PrintPageEventArgs)
         Dim ny As Integer = 0

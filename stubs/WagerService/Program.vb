@@ -8,31 +8,49 @@ Imports System.Text
 Imports System.Xml
 Imports System.Xml.Serialization
 
-Module Program
+Public Module Program
     Public Const NS As String = "http://gws.galvatec.com/"
     Private Const SoapNS As String = "http://schemas.xmlsoap.org/soap/envelope/"
 
     ''' <summary>WagerService PORT [DATAFILE]: serves until killed.</summary>
     Sub Main(ByVal args() As String)
         Dim file As String = If(args.Length > 1, args(1), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WagerData.xml"))
-        Dim server As New Wager(WagerData.Load(file))
-        Dim listener As New HttpListener
-        listener.Prefixes.Add("http://*:" & args(0) & "/")
-        listener.Start()
+        Start(CInt(args(0)), New Wager(WagerData.Load(file)))
         Console.WriteLine("wager stand-in listening on port " & args(0))
-        Do
-            Dim ctx As HttpListenerContext = listener.GetContext()
-            Try
-                Dim reply As Byte() = Answer(server, ctx.Request.Url.AbsolutePath, ctx.Request.InputStream)
-                ctx.Response.ContentType = "text/xml; charset=utf-8"
-                ctx.Response.OutputStream.Write(reply, 0, reply.Length)
-            Catch ex As Exception
-                Console.WriteLine(ex.ToString)
-                ctx.Response.StatusCode = 500
-            End Try
-            ctx.Response.Close()
-        Loop
+        Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
+
+    ''' <summary>
+    ''' Answers on a background thread. The prefix takes any host name, since the terminals reach
+    ''' it as their proxy under the service's own address.
+    ''' </summary>
+    Public Function Start(ByVal port As Integer, ByVal server As Wager) As HttpListener
+        Dim listener As New HttpListener
+        listener.Prefixes.Add("http://*:" & port.ToString & "/")
+        listener.Start()
+        Dim th As New Threading.Thread(Sub()
+                                           Do While listener.IsListening
+                                               Dim ctx As HttpListenerContext
+                                               Try
+                                                   ctx = listener.GetContext()
+                                               Catch
+                                                   Exit Do
+                                               End Try
+                                               Try
+                                                   Dim reply As Byte() = Answer(server, ctx.Request.Url.AbsolutePath, ctx.Request.InputStream)
+                                                   ctx.Response.ContentType = "text/xml; charset=utf-8"
+                                                   ctx.Response.OutputStream.Write(reply, 0, reply.Length)
+                                               Catch ex As Exception
+                                                   Console.WriteLine(ex.ToString)
+                                                   ctx.Response.StatusCode = 500
+                                               End Try
+                                               ctx.Response.Close()
+                                           Loop
+                                       End Sub)
+        th.IsBackground = True
+        th.Start()
+        Return listener
+    End Function
 
     ''' <summary>
     ''' Reads the method and its parameters from the request body by the client's own signature of

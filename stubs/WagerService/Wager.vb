@@ -12,6 +12,11 @@ Public Class Wager
     Public ReadOnly synced As New Dictionary(Of String, String)
     ''' <summary>The community of the request's address (wsATR.asmx is ATR); empty for the default one.</summary>
     Public Community As String = ""
+    ''' <summary>
+    ''' The program runs from this time on: a track's current race goes off when its MTP from the
+    ''' data file has passed, and each later race 15 minutes after the one before.
+    ''' </summary>
+    Public Started As DateTime = DateTime.Now
 
     Public Sub New(ByVal d As WagerData)
         data = d
@@ -41,7 +46,22 @@ Public Class Wager
     End Function
 
     Private Function FindTrack(ByVal tid As String) As tracksinfo
-        Return data.tracks.FirstOrDefault(Function(x) x.tid = tid)
+        Dim tk As tracksinfo = data.tracks.FirstOrDefault(Function(x) x.tid = tid)
+        Return If(tk Is Nothing, Nothing, Progress(tk))
+    End Function
+
+    ''' <summary>The track as it stands now: current race, minutes to post and done flag.</summary>
+    Private Function Progress(ByVal tk As tracksinfo) As tracksinfo
+        Dim c As tracksinfo = Clone(tk)
+        If c.crc = 0 OrElse c.dun <> 0 Then Return c
+        Dim e As Integer = CInt(Math.Floor((DateTime.Now - Started).TotalMinutes))
+        Dim run As Integer = If(e > tk.mtp, 1 + (e - tk.mtp - 1) \ 15, 0)
+        c.crc = tk.crc + run
+        c.mtp = tk.mtp + run * 15 - e
+        If c.crc > c.nrs Then
+            c.crc = c.nrs : c.dun = 1 : c.mtp = 0
+        End If
+        Return c
     End Function
 
     Private Function RacesOf(ByVal tid As String) As raceinfo()
@@ -157,7 +177,7 @@ Public Class Wager
     Public Function GetTracks(ByVal lid As Long) As Tracks
         Dim t As Terminal = FindTerminal(lid)
         If t Is Nothing Then Return New Tracks With {.exm = "TERMINAL " & lid.ToString & " NOT FOUND"}
-        Dim trk() As tracksinfo = data.tracks.Select(Function(x) Clone(x)).ToArray
+        Dim trk() As tracksinfo = data.tracks.Select(Function(x) Progress(x)).ToArray
         For i As Integer = 0 To trk.Length - 1
             trk(i).tdx = i + 1
             trk(i).dat = Today

@@ -1,0 +1,154 @@
+Imports System.Reflection
+Imports System.Threading
+Imports Terminals.MeldeVik
+Imports WagerService
+
+''' <summary>
+''' What the tests share: the stand-in server on a port of this machine, the terminal signed in
+''' against it as Sub Main leaves it, one UI thread that owns the forms, answers for the modal
+''' dialogs, and access to TermA's private state.
+''' </summary>
+Public NotInheritable Class Harness
+    Public Shared ReadOnly Port As Integer = New Random().Next(20000, 40000)
+    Private Shared server As Wager
+    Private Shared host As Control
+
+    ''' <summary>The Windows chime PlaySimpleSound plays, from stubs/Sounds, under its Windows name.</summary>
+    Shared Sub New()
+        Dim stub As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "Sounds", "chimes.wav")
+        File.Copy(stub, "c:\Windows\Media\chimes.wav", True)
+    End Sub
+
+    ''' <summary>A fresh stand-in with the data file, and the terminal's globals as Main sets them.</summary>
+    Public Shared Function SignIn(ByVal lid As Long, ByVal cmy As String) As Wager
+        If server Is Nothing Then
+            server = New Wager(WagerData.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WagerData.xml")))
+            WagerService.Program.Start(Port, server)
+        End If
+        Dim fresh As New Wager(WagerData.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WagerData.xml")))
+        For Each f As FieldInfo In GetType(Wager).GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+            If Not f.IsInitOnly Then f.SetValue(server, f.GetValue(fresh))
+        Next
+        For Each f As String In {"data", "bets", "vouchers"}
+            GetType(Wager).GetField(f, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(server, GetType(Wager).GetField(f, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(fresh))
+        Next
+        AppPath = "C:\Terminal"
+        ReDim sp(4)
+        sp(1).sdx = 1 : sp(1).spt = "G" : sp(1).vsp = "Greyhound"
+        sp(2).sdx = 2 : sp(2).spt = "T" : sp(2).vsp = "Thoroughbred"
+        sp(3).sdx = 3 : sp(3).spt = "H" : sp(3).vsp = "Harness"
+        sp(4).sdx = 4 : sp(4).spt = "J" : sp(4).vsp = "Jai Alai"
+        Qa.dateFormat = "yyyy-MM-dd"
+        modMain.lid = lid : modMain.cmy = cmy
+        wsd.Url = "http://127.0.0.1:" & Port.ToString & "/ws" & cmy & ".asmx"
+        GetPools()
+        Assert.Equal("success", GetTerminalRecord())
+        ldd = t.lid
+        dat = "" : spt = " " : sig = " " : tdx = 0 : nts = 0
+        CashOpen = 0 : CashCurr = 0 : AccumBets = 0 : AccumPays = 0
+        Return server
+    End Function
+
+    ''' <summary>Runs a on the one thread that owns every form of the tests.</summary>
+    Public Shared Sub Ui(ByVal a As Action)
+        If host Is Nothing Then
+            Dim ready As New ManualResetEvent(False)
+            Dim th As New Thread(Sub()
+                                     host = New Control
+                                     host.CreateControl()
+                                     Dim h As IntPtr = host.Handle
+                                     ready.Set()
+                                     Application.Run()
+                                 End Sub)
+            th.IsBackground = True
+            th.SetApartmentState(ApartmentState.STA)
+            th.Start()
+            ready.WaitOne()
+        End If
+        Dim err As Exception = Nothing
+        host.Invoke(New Action(Sub()
+                                   Try
+                                       a()
+                                   Catch ex As Exception
+                                       err = ex
+                                   End Try
+                               End Sub))
+        If err IsNot Nothing Then Throw New Exception(err.ToString)
+    End Sub
+
+    ''' <summary>Lets posted updates and timers run on the UI thread.</summary>
+    Public Shared Sub Pump(Optional ByVal ms As Integer = 300)
+        Dim until As Date = Date.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While Date.Now < until
+    End Sub
+
+    ''' <summary>
+    ''' Runs a, answering each Qax dialog it opens in turn: True presses the first button, False
+    ''' the second; text is typed first. Returns the messages the dialogs showed.
+    ''' </summary>
+    Public Shared Function Answering(ByVal a As Action, ParamArray replies() As Object) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim n As Integer = 0
+        Dim tm As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                For Each f As Form In Application.OpenForms
+                                    Dim q As Qax = TryCast(f, Qax)
+                                    If q IsNot Nothing AndAlso q.Visible Then
+                                        shown.Add(q.lblHeader.Text & "|" & q.txtIn.Text)
+                                        Dim r As Object = If(n < replies.Length, replies(n), True)
+                                        n += 1
+                                        If TypeOf r Is String Then
+                                            q.txtOut.Text = r
+                                            q.Buttons1.PerformClick()
+                                        ElseIf TypeOf r Is Action(Of Qax) Then
+                                            DirectCast(r, Action(Of Qax))(q)
+                                        ElseIf CBool(r) Then
+                                            q.Buttons1.PerformClick()
+                                        Else
+                                            q.Buttons2.PerformClick()
+                                        End If
+                                        Exit For
+                                    End If
+                                Next
+                            End Sub
+        tm.Start()
+        Try
+            a()
+        Finally
+            tm.Stop()
+            tm.Dispose()
+        End Try
+        Return shown
+    End Function
+
+    Public Shared Function GetPriv(ByVal o As Object, ByVal name As String) As Object
+        Return o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(o)
+    End Function
+
+    Public Shared Sub SetPriv(ByVal o As Object, ByVal name As String, ByVal value As Object)
+        o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(o, value)
+    End Sub
+
+    Public Shared Function CallPriv(ByVal o As Object, ByVal name As String, ParamArray args() As Object) As Object
+        Return o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, args)
+    End Function
+
+    ''' <summary>The main screen as Main runs it, loaded, with its first timer cycle done.</summary>
+    Public Shared Function Screen() As TermA
+        Dim f As TermA = Terminals.My.MyProject.Forms.TermA
+        If Not f.Visible Then f.Show()
+        Do Until f.GDtimerA.Interval = 40000
+            Pump(200)
+        Loop
+        Pump()
+        Return f
+    End Function
+
+    Public Shared Sub Click(ByVal b As Button)
+        b.PerformClick()
+        Pump()
+    End Sub
+End Class
