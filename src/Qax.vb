@@ -162,7 +162,9 @@ Public Class Qax
                 Buttons2.Text = "CANCEL"
                 txtIn.Visible = False
                 txtOut.Visible = False
+                Controls.Remove(cal)
                 cal = New Rosnet.rosCalendar
+                Controls.Add(cal) : cal.Location = New System.Drawing.Point(5, 29)
                 cal.Visible = True
                 cal.oneDate = True
                 ' txtIn is hidden in the date presets, but its text still reaches the calendar as
@@ -176,7 +178,9 @@ Public Class Qax
                 Buttons2.Text = "CANCEL"
                 txtIn.Visible = False
                 txtOut.Visible = False
+                Controls.Remove(cal)
                 cal = New Rosnet.rosCalendar
+                Controls.Add(cal) : cal.Location = New System.Drawing.Point(5, 29)
                 cal.Visible = True
                 cal.twoDates = True
                 cal.msg = txtIn.Text

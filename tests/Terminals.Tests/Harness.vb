@@ -95,6 +95,11 @@ Public NotInheritable Class Harness
         Dim tm As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler tm.Tick, Sub()
                                 For Each f As Form In Application.OpenForms
+                                    If TypeOf f Is PrintPreviewDialog AndAlso f.Visible Then
+                                        shown.Add("PREVIEW|" & DirectCast(f, PrintPreviewDialog).Document.DefaultPageSettings.Landscape.ToString)
+                                        f.Close()
+                                        Exit For
+                                    End If
                                     Dim q As Qax = TryCast(f, Qax)
                                     If q IsNot Nothing AndAlso q.Visible Then
                                         shown.Add(q.lblHeader.Text & "|" & q.txtIn.Text)
@@ -136,15 +141,25 @@ Public NotInheritable Class Harness
         Return o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, args)
     End Function
 
-    ''' <summary>The main screen as Main runs it, loaded, with its first timer cycle done.</summary>
+    ''' <summary>A new main screen as Main runs it, loaded, with its first timer cycle done.</summary>
     Public Shared Function Screen() As TermA
+        Terminals.My.MyProject.Forms.TermA = Nothing
         Dim f As TermA = Terminals.My.MyProject.Forms.TermA
-        If Not f.Visible Then f.Show()
+        f.Show()
         Do Until f.GDtimerA.Interval = 40000
             Pump(200)
         Loop
         Pump()
         Return f
+    End Function
+
+    ''' <summary>Picks the days a to b in the date dialog q's calendar, then presses OK.</summary>
+    Public Shared Function PickDates(ByVal a As Date, ByVal b As Date) As Action(Of Qax)
+        Return Sub(q As Qax)
+                   Dim cal As Control = q.Controls.OfType(Of Rosnet.rosCalendar)().Single(Function(c) c.Visible)
+                   cal.Controls.OfType(Of MonthCalendar)().Single().SelectionRange = New SelectionRange(a, b)
+                   q.Buttons1.PerformClick()
+               End Sub
     End Function
 
     Public Shared Sub Click(ByVal b As Button)
