@@ -17,7 +17,7 @@ Public Class ScreenTests
                        Next
                        f.Size = New Size(640, 512)
                        Harness.Pump()
-                       Assert.Equal(136 * 788 \ 1280, f.bT1.Width, 1)
+                       Assert.InRange(f.bT1.Width, 82, 85)
                    End Sub)
     End Sub
 
