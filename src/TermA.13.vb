@@ -79,7 +79,8 @@ Partial Public Class TermA
     End Sub
 
     ''' <summary>
-    ''' Race buttons by Tag (the race number), and the soccer control's first race of a pool.
+    ''' Race buttons by Tag (the race number), and the soccer control's first race of a pool, whose
+    ''' pool the soccer card then bets into.
     ''' </summary>
     Private Sub SelectRace(ByVal n As Integer)
         If tdx = 0 OrElse di.tk(tdx).rc Is Nothing Then Exit Sub
@@ -95,6 +96,7 @@ Partial Public Class TermA
         DisplayPools()
         ResetPoolButtons()
         DoResetBet()
+        If soccerMode Then SelectPool(1)
         focusTxtTicket()
     End Sub
 

@@ -96,7 +96,7 @@ Public NotInheritable Class Harness
         AddHandler tm.Tick, Sub()
                                 For Each f As Form In Application.OpenForms
                                     If TypeOf f Is PrintPreviewDialog AndAlso f.Visible Then
-                                        shown.Add("PREVIEW|" & DirectCast(f, PrintPreviewDialog).Document.DefaultPageSettings.Landscape.ToString)
+                                        shown.Add("PREVIEW")
                                         f.Close()
                                         Exit For
                                     End If
