@@ -109,7 +109,7 @@ Public Class ctlCash
             d = String.Empty
             ven = String.Empty
             'remove old cash drawer file and create new file
-            If File.Exists(AppPath + "\cash\cashregister.txt") Then
+            If File.Exists(AppPath + "\cash\cashRegister.txt") Then
                 Dim f As New FileInfo(AppPath + "\cash\cashRegister.txt")
                 If f.Length > 0 Then
                     Dim xx As ArrayList = Me.readCashDrawer

@@ -17,7 +17,9 @@ Public Class BetTests
         Dim server = Harness.SignIn(1001, "SEW")
         Harness.Ui(Sub()
                        Dim f As TermA = Harness.Screen()
+                       Dim printed As Integer = Harness.Pdfs()
                        Dim ser As String = KeyWinBet(f, f.b5, f.d4)
+                       Assert.True(Harness.PrintedAfter(printed))
                        Assert.Equal(997, t.bal)
                        Assert.Equal(3, CashCurr)
                        Assert.Contains("," & ser & ",3.00,", File.ReadAllText(AppPath & "\cash\cashRegister.txt"))
@@ -28,6 +30,7 @@ Public Class BetTests
                        Harness.Answering(Sub() Harness.Click(f.btnSubmit), True)
                        Assert.Equal(15.6, AccumPays, 2)
                        Assert.Equal(3 - 15.6, CashCurr, 2)
+                       Assert.True(Harness.PrintedAfter(printed + 1))
 
                        Harness.Click(f.btnCancelLastBet)
                        Harness.Answering(Sub() Harness.Click(f.btnSubmit), True)

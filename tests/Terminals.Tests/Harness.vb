@@ -40,6 +40,10 @@ Public NotInheritable Class Harness
         sp(4).sdx = 4 : sp(4).spt = "J" : sp(4).vsp = "Jai Alai"
         Qa.dateFormat = "yyyy-MM-dd"
         modMain.lid = lid : modMain.cmy = cmy
+        TerminalInfo("PUT")
+        Ticket.Printer = "TicketPrinter" : Ticket.LogoFile = "sewlogo" : Ticket.LogoSize = "275,200"
+        Ticket.row0 = "SHOP NAME GOES HERE"
+        TicketInfo("PUT")
         wsd.Url = "http://127.0.0.1:" & Port.ToString & "/ws" & cmy & ".asmx"
         GetPools()
         Assert.Equal("success", GetTerminalRecord())
@@ -160,6 +164,21 @@ Public NotInheritable Class Harness
                    cal.Controls.OfType(Of MonthCalendar)().Single().SelectionRange = New SelectionRange(a, b)
                    q.Buttons1.PerformClick()
                End Sub
+    End Function
+
+    ''' <summary>The PDF files the printer stand-in has written so far.</summary>
+    Public Shared Function Pdfs() As Integer
+        Dim dir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Return If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf").Length, 0)
+    End Function
+
+    ''' <summary>Waits until the printer stand-in has written more than n PDF files.</summary>
+    Public Shared Function PrintedAfter(ByVal n As Integer) As Boolean
+        Dim until As Date = Date.Now.AddSeconds(20)
+        Do Until Pdfs() > n OrElse Date.Now > until
+            Thread.Sleep(250)
+        Loop
+        Return Pdfs() > n
     End Function
 
     Public Shared Sub Click(ByVal b As Button)
