@@ -123,6 +123,8 @@ Public Class ctlOblanix
             ' whose columns are being rebuilt.
             dgvOblanix.DataSource = Nothing
             dgvOblanix.ForeColor = Color.Black
+            ' The balance view sized its columns to their cells; these columns take the widths set below.
+            dgvOblanix.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
 
 
             ' With auto-generation off, only the nine columns below show. Each binds by its

@@ -12,6 +12,7 @@ Public NotInheritable Class Harness
     Public Shared ReadOnly Port As Integer = New Random().Next(20000, 40000)
     Private Shared server As Wager
     Private Shared host As Control
+    Private Shared answeringNow As Boolean
 
     ''' <summary>The Windows chime PlaySimpleSound plays, from stubs/Sounds, under its Windows name.</summary>
     Shared Sub New()
@@ -95,10 +96,20 @@ Public NotInheritable Class Harness
     ''' </summary>
     Public Shared Function Answering(ByVal a As Action, ParamArray replies() As Object) As List(Of String)
         Dim shown As New List(Of String)
+        If answeringNow Then
+            a()
+            Return shown
+        End If
+        answeringNow = True
         Dim n As Integer = 0
         Dim tm As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler tm.Tick, Sub()
                                 For Each f As Form In Application.OpenForms
+                                    If f.Visible AndAlso f.GetType.Name = "MessageBoxForm" Then
+                                        shown.Add("MESSAGEBOX|" & f.Text)
+                                        f.Close()
+                                        Exit For
+                                    End If
                                     If TypeOf f Is PrintPreviewDialog AndAlso f.Visible Then
                                         shown.Add("PREVIEW")
                                         f.Close()
@@ -129,6 +140,7 @@ Public NotInheritable Class Harness
         Finally
             tm.Stop()
             tm.Dispose()
+            answeringNow = False
         End Try
         Return shown
     End Function
@@ -181,8 +193,11 @@ Public NotInheritable Class Harness
         Return Pdfs() > n
     End Function
 
+    ''' <summary>Presses b; a dialog that it opens is answered with its first button.</summary>
     Public Shared Sub Click(ByVal b As Button)
-        b.PerformClick()
-        Pump()
+        Answering(Sub()
+                      b.PerformClick()
+                      Pump()
+                  End Sub)
     End Sub
 End Class
