@@ -6,7 +6,7 @@ set -e
 cd "$(dirname "$0")"
 PORT=${PORT:-8765}
 dotnet build stubs/WagerService -v q -nologo > /dev/null
-[ -f stubs/pdiscan/libpdiscan64.so ] || gcc -shared -fPIC -O2 -o stubs/pdiscan/libpdiscan64.so stubs/pdiscan/pdiscan.c -lpthread 2>/dev/null || true
+gcc -shared -fPIC -O2 -o stubs/pdiscan/libpdiscan64.so stubs/pdiscan/pdiscan.c -lpthread
 mkdir -p run
 cp -n stubs/Sounds/chimes.wav 'run/c:\Windows\Media\chimes.wav' 2>/dev/null || true
 mono stubs/WagerService/bin/Debug/net48/WagerService.exe "$PORT" > run/wagerservice.log 2>&1 &
@@ -14,7 +14,8 @@ server=$!
 trap 'kill $server' EXIT
 sleep 2
 cd run
-export http_proxy=http://127.0.0.1:$PORT LD_LIBRARY_PATH=$PWD/../stubs/pdiscan
+touch slips.txt
+export http_proxy=http://127.0.0.1:$PORT LD_LIBRARY_PATH=$PWD/../stubs/pdiscan PDISCAN_SLIPS=${PDISCAN_SLIPS:-$PWD/slips.txt}
 if [ -n "$DISPLAY" ]; then
   mono ../src/bin/Debug/net48/Terminals.exe
 else

@@ -287,8 +287,9 @@ Partial Public Class TermA
     End Function
 
     ''' <summary>
-    ''' The runner counts of the legs of pool tps at track tdx, from the first race offering it;
-    ''' legRace becomes that pool's first leg.
+    ''' The runner counts of the legs of pool tps at track tdx, from the first race offering it,
+    ''' which becomes legRace; the pool's legs entry lists the races of its later legs, as
+    ''' SelectPool reads it.
     ''' </summary>
     Private Function getRunnerRaceCounts() As Integer()
         Dim counts(-1) As Integer
@@ -297,11 +298,12 @@ Partial Public Class TermA
             Dim p As Integer = Array.IndexOf(di.tk(tdx).rc(x).pls.Split(","), tps)
             If p >= 0 Then
                 Dim legs() As String = di.tk(tdx).rc(x).lgs.Split(";")(p).Split(",")
-                ReDim counts(legs.Length - 1)
+                ReDim counts(legs.Length)
+                counts(0) = di.tk(tdx).rc(x).nrn
                 For l As Integer = 0 To legs.Length - 1
-                    counts(l) = di.tk(tdx).rc(GetRdx(CInt(legs(l)))).nrn
+                    counts(l + 1) = di.tk(tdx).rc(GetRdx(CInt(legs(l)))).nrn
                 Next
-                legRace = CInt(legs(0))
+                legRace = di.tk(tdx).rc(x).rac
                 Exit For
             End If
         Next

@@ -16,17 +16,18 @@ Public NotInheritable Class Harness
 
     ''' <summary>The Windows chime PlaySimpleSound plays, from stubs/Sounds, under its Windows name.</summary>
     Shared Sub New()
-        Dim stub As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "Sounds", "chimes.wav")
+        Directory.SetCurrentDirectory(Path.GetDirectoryName(GetType(Harness).Assembly.Location))
+        Dim stub As String = Path.Combine("..", "..", "..", "..", "..", "stubs", "Sounds", "chimes.wav")
         File.Copy(stub, "c:\Windows\Media\chimes.wav", True)
     End Sub
 
     ''' <summary>A fresh stand-in with the data file, and the terminal's globals as Main sets them.</summary>
     Public Shared Function SignIn(ByVal lid As Long, ByVal cmy As String) As Wager
         If server Is Nothing Then
-            server = New Wager(WagerData.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WagerData.xml")))
+            server = New Wager(WagerData.Load(Path.GetFullPath("WagerData.xml")))
             WagerService.Program.Start(Port, server)
         End If
-        Dim fresh As New Wager(WagerData.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WagerData.xml")))
+        Dim fresh As New Wager(WagerData.Load(Path.GetFullPath("WagerData.xml")))
         For Each f As FieldInfo In GetType(Wager).GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
             If Not f.IsInitOnly Then f.SetValue(server, f.GetValue(fresh))
         Next
@@ -110,6 +111,12 @@ Public NotInheritable Class Harness
                                         f.Close()
                                         Exit For
                                     End If
+                                    If TypeOf f Is trackSelect AndAlso f.Visible AndAlso GetPriv(f, "pools") Then
+                                        Dim ts As trackSelect = f
+                                        shown.Add("TRACKS|" & String.Join(",", ts.lstTracks.Items.Cast(Of ListViewItem).Select(Function(i) i.Text)))
+                                        ts.lstTracks.Items(0).Selected = True
+                                        Exit For
+                                    End If
                                     If TypeOf f Is PrintPreviewDialog AndAlso f.Visible Then
                                         shown.Add("PREVIEW")
                                         f.Close()
@@ -159,6 +166,7 @@ Public NotInheritable Class Harness
 
     ''' <summary>A new main screen as Main runs it, loaded, with its first timer cycle done.</summary>
     Public Shared Function Screen() As TermA
+        If Terminals.My.MyProject.Forms.m_TermA IsNot Nothing Then Terminals.My.MyProject.Forms.m_TermA.Close()
         Terminals.My.MyProject.Forms.TermA = Nothing
         Dim f As TermA = Terminals.My.MyProject.Forms.TermA
         f.Show()
