@@ -172,4 +172,12 @@ Public Class BetTests
                        Assert.Contains(shown, Function(m) m.StartsWith("PREVIEW"))
                    End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TicketBarcodeReadsBackAsItsSerial()
+        Dim image As Bitmap = Harness.CallPriv(New PrintTicket, "GenerateBarCode", "100042")
+        Dim read As ZXing.Result = New ZXing.BarcodeReader().Decode(image)
+        Assert.Equal("100042", read.Text)
+        Assert.Equal(ZXing.BarcodeFormat.CODE_128, read.BarcodeFormat)
+    End Sub
 End Class
