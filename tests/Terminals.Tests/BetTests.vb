@@ -4,7 +4,7 @@ Public Class BetTests
     ''' <summary>Performance, sport, Romford (race 3 is current), WIN, post and unit, as a clerk keys them.</summary>
     Private Shared Function KeyWinBet(ByVal f As TermA, ByVal post As Button, ByVal unit As Button) As String
         Harness.Click(f.btnAllData)
-        Harness.Click(f.btnSig1) : Harness.Click(f.btnSport1) : Harness.Click(f.bT1)
+        Harness.Romford(f)
         Harness.Click(f.bP1) : Harness.Click(post) : Harness.Click(unit)
         Harness.Click(f.btnSet)
         Harness.Answering(Sub() Harness.Click(f.btnSend), True)
@@ -94,7 +94,7 @@ Public Class BetTests
         Dim server = Harness.SignIn(1001, "SEW")
         Harness.Ui(Sub()
                        Dim f As TermA = Harness.Screen()
-                       Harness.Click(f.btnSig1) : Harness.Click(f.btnSport1) : Harness.Click(f.bT1)
+                       Harness.Romford(f)
                        Harness.Click(f.bP8)
                        Assert.Equal("Enter Leg  1 of  3   Race 3", f.labLegs.Text)
                        Harness.Click(f.b1) : Harness.Click(f.b2) : Harness.Click(f.T1)
@@ -118,7 +118,7 @@ Public Class BetTests
         Harness.SignIn(1001, "SEW")
         Harness.Ui(Sub()
                        Dim f As TermA = Harness.Screen()
-                       Harness.Click(f.btnSig1) : Harness.Click(f.btnSport1) : Harness.Click(f.bT1)
+                       Harness.Romford(f)
                        Harness.Click(f.bRace2) : Harness.Click(f.bP1) : Harness.Click(f.b1) : Harness.Click(f.d3)
                        Harness.Click(f.btnSet)
                        Dim shown = Harness.Answering(Sub() Harness.Click(f.btnSend), True)
@@ -133,7 +133,7 @@ Public Class BetTests
         Harness.SignIn(1001, "SEW")
         Harness.Ui(Sub()
                        Dim f As TermA = Harness.Screen()
-                       Harness.Click(f.btnSig1) : Harness.Click(f.btnSport1) : Harness.Click(f.bT1)
+                       Harness.Romford(f)
                        Harness.Click(f.bRace2)
                        Harness.Click(f.btnResult)
                        Dim rst As Results = Application.OpenForms.OfType(Of Results).Single

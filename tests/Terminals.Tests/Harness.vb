@@ -201,6 +201,11 @@ Public NotInheritable Class Harness
         Return Pdfs() > n
     End Function
 
+    ''' <summary>Afternoon, greyhounds, Romford: its race 3 is the current one when the stand-in starts.</summary>
+    Public Shared Sub Romford(ByVal f As TermA)
+        Click(f.btnSig1) : Click(f.btnSport1) : Click(f.bT1)
+    End Sub
+
     ''' <summary>Presses b; a dialog that it opens is answered with its first button.</summary>
     Public Shared Sub Click(ByVal b As Button)
         Answering(Sub()

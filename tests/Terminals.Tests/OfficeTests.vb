@@ -91,7 +91,7 @@ Public Class OfficeTests
         Harness.SignIn(1001, "SEW")
         Harness.Ui(Sub()
                        Dim f As TermA = Harness.Screen()
-                       Harness.Click(f.btnSig1) : Harness.Click(f.btnSport1) : Harness.Click(f.bT1)
+                       Harness.Romford(f)
                        Harness.Click(f.bP1) : Harness.Click(f.b3) : Harness.Click(f.d3) : Harness.Click(f.btnSet)
                        Harness.Answering(Sub() Harness.Click(f.btnSend), True)
                        Harness.CallPriv(f, "labBalance_Click", f.labBalance, EventArgs.Empty)
@@ -118,7 +118,7 @@ Public Class OfficeTests
                        Assert.Equal(day.ToString("yyyy-MM-dd"), edt)
                        Assert.Contains(shown, Function(m) m.Contains("NO TRANSACTIONS RETURNED!"))
 
-                       Harness.Click(f.btnSig1) : Harness.Click(f.btnSport1) : Harness.Click(f.bT1)
+                       Harness.Romford(f)
                        Harness.Click(f.bP1) : Harness.Click(f.b3) : Harness.Click(f.d3) : Harness.Click(f.btnSet)
                        Harness.Answering(Sub() Harness.Click(f.btnSend), True)
                        For Each b As Button In {f.bX1, f.bX2, f.bX3, f.bX5}

@@ -47,7 +47,7 @@ Public Class ScannerTests
         Dim quadpot As String = Slip(2, New Dictionary(Of Integer, Integer()) From {{7, {4}}, {11, {1}}, {12, {4}}, {13, {7}}, {14, {10}}})
         Dim scoop6 As String = Slip(3, New Dictionary(Of Integer, Integer()) From {{11, {1, 3, 5, 7, 9, 11}}})
         Dim shown = Scan(Sub(f)
-                             Harness.Click(f.btnSig1) : Harness.Click(f.btnSport1) : Harness.Click(f.bT1)
+                             Harness.Romford(f)
                          End Sub, Sub(f, s) Assert.True(2 = s.Where(Function(m) m = "TRACKS|NEWBURY POTS").Count, String.Join(";", s) & " " & CType(Harness.GetPriv(f, "msg"), timedMsg).Message), exacta, quadpot, scoop6)
         Dim tx = wsd.GetTransactions(lid, t.org, t.grp, "", "")
         Assert.Equal({"0G101 3 EX 5/2 1", "0T102 3 Q4 1/2/3/4 2", "0T102 1 C6 1/1/1/1/1/1 2"},
@@ -60,7 +60,7 @@ Public Class ScannerTests
         Dim noFourthLeg As String = Slip(2, New Dictionary(Of Integer, Integer()) From {{7, {4}}, {11, {1}}, {12, {4}}, {13, {7}}})
         Dim notInRace As String = Slip(1, New Dictionary(Of Integer, Integer()) From {{6, {5}}, {9, {11}}, {19, {1}}, {14, {3}}})
         Dim romford As Action(Of TermA) = Sub(f)
-                                              Harness.Click(f.btnSig1) : Harness.Click(f.btnSport1) : Harness.Click(f.bT1)
+                                              Harness.Romford(f)
                                           End Sub
         Scan(romford, Sub(f, s) Assert.Equal("FOURTH LEG NOT SELECTED,   BET INCOMPLETE", CType(Harness.GetPriv(f, "msg"), timedMsg).Message), noFourthLeg)
         Assert.Equal(0, wsd.GetTransactions(lid, t.org, t.grp, "", "").ntx)

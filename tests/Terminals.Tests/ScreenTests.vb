@@ -52,7 +52,7 @@ Public Class ScreenTests
         Dim server = Harness.SignIn(1001, "SEW")
         Harness.Ui(Sub()
                        Dim f As TermA = Harness.Screen()
-                       Harness.Click(f.btnSig1) : Harness.Click(f.btnSport1) : Harness.Click(f.bT1)
+                       Harness.Romford(f)
                        server.Started = server.Started.AddMinutes(-6)
                        server.GetTerminalRecord(1001).job = "s"
                        Harness.CallPriv(f, "GetCycleRecords")
