@@ -23,17 +23,15 @@ Public NotInheritable Class Harness
 
     ''' <summary>A fresh stand-in with the data file, and the terminal's globals as Main sets them.</summary>
     Public Shared Function SignIn(ByVal lid As Long, ByVal cmy As String) As Wager
-        If server Is Nothing Then
-            server = New Wager(WagerData.Load(Path.GetFullPath("WagerData.xml")))
-            WagerService.Program.Start(Port, server)
-        End If
         Dim fresh As New Wager(WagerData.Load(Path.GetFullPath("WagerData.xml")))
-        For Each f As FieldInfo In GetType(Wager).GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
-            If Not f.IsInitOnly Then f.SetValue(server, f.GetValue(fresh))
-        Next
-        For Each f As String In {"data", "bets", "vouchers"}
-            GetType(Wager).GetField(f, BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(server, GetType(Wager).GetField(f, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(fresh))
-        Next
+        If server Is Nothing Then
+            server = fresh
+            WagerService.Program.Start(Port, server)
+        Else
+            For Each f As FieldInfo In GetType(Wager).GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+                f.SetValue(server, f.GetValue(fresh))
+            Next
+        End If
         AppPath = "C:\Terminal"
         ReDim sp(4)
         sp(1).sdx = 1 : sp(1).spt = "G" : sp(1).vsp = "Greyhound"
