@@ -80,10 +80,10 @@ Public Class PrintTicket
         ' default.
         doc.PrintController = New StandardPrintController
         AddHandler doc.PrintPage, AddressOf Doc_PrintW2gTicket
-        ' The printer name must be set before Print is called.
-        doc.PrinterSettings.PrinterName = Ticket.Printer
         ar = t
         Try
+            ' The printer name must be set before Print is called.
+            doc.PrinterSettings.PrinterName = Ticket.Printer
             doc.Print()
         Catch
             ManualTicketW2G(tx)
@@ -338,7 +338,6 @@ Public Class PrintTicket
         doc = New PrintDocument
         doc.PrintController = New StandardPrintController
         AddHandler doc.PrintPage, AddressOf Doc_PrintTicket
-        doc.PrinterSettings.PrinterName = Ticket.Printer
         ar = r
         Try
             ' Clipboard calls need an STA thread and can fail while another program holds the
@@ -381,6 +380,7 @@ Public Class PrintTicket
             w = ex.Message
         End Try
         Try
+            doc.PrinterSettings.PrinterName = Ticket.Printer
             doc.Print()
         Catch
             ManualTicket(r)
@@ -923,9 +923,9 @@ Public Class PrintTicket
         doc = New PrintDocument
         doc.PrintController = New StandardPrintController
         AddHandler doc.PrintPage, AddressOf Doc_PrintVoucher
-        doc.PrinterSettings.PrinterName = Ticket.Printer
         vr = v
         Try
+            doc.PrinterSettings.PrinterName = Ticket.Printer
             doc.Print()
         Catch
         End Try
@@ -1674,7 +1674,7 @@ Public Class PrintTicket
         Try
             ' When the file is missing, nothing is drawn. The handler still returns normally, so
             ' an empty page goes to the printer.
-            If Not File.Exists(AppPath & "\cash\CashRegister.txt") Then
+            If Not File.Exists(AppPath & "\cash\cashRegister.txt") Then
                 ans = Qa.Answer("Register IS Empty.!", Qax.Presets.onlyOK, "", 10, 10, 408, 496)
                 Exit Sub
             End If
@@ -1687,7 +1687,7 @@ Public Class PrintTicket
             sFloatAmount = 0
             sEndTime = ""
             sBeginTime = ""
-            aList = File.ReadAllLines(AppPath & "\cash\CashRegister.txt")
+            aList = File.ReadAllLines(AppPath & "\cash\cashRegister.txt")
             For Each f In aList
                 If f.Length > 0 Then
                     fs = f

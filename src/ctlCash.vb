@@ -148,7 +148,7 @@ Public Class ctlCash
                                     If spl(2).Substring(0, 1) = "R" Then
                                         spl(3) = n.ToString
                                     End If
-                                    reg = reg
+                                    reg = spl(2)
                                     amt = CDbl(spl(3))
                                     emp = spl(4)
                                     mtd = spl(5)
