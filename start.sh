@@ -9,6 +9,7 @@ dotnet build stubs/WagerService -v q -nologo > /dev/null
 gcc -shared -fPIC -O2 -o stubs/pdiscan/libpdiscan64.so stubs/pdiscan/pdiscan.c -lpthread
 mkdir -p run
 cp -n stubs/Sounds/chimes.wav 'run/c:\Windows\Media\chimes.wav' 2>/dev/null || true
+cp src/ToolTips.txt 'src/bin/Debug/net48\ToolTips.txt'
 mono stubs/WagerService/bin/Debug/net48/WagerService.exe "$PORT" > run/wagerservice.log 2>&1 &
 server=$!
 trap 'kill $server' EXIT

@@ -14,11 +14,12 @@ Public NotInheritable Class Harness
     Private Shared host As Control
     Private Shared answeringNow As Boolean
 
-    ''' <summary>The Windows chime PlaySimpleSound plays, from stubs/Sounds, under its Windows name.</summary>
+    ''' <summary>The Windows chime PlaySimpleSound plays, from stubs/Sounds, and the tooltips file, under their Windows names.</summary>
     Shared Sub New()
         Directory.SetCurrentDirectory(Path.GetDirectoryName(GetType(Harness).Assembly.Location))
         Dim stub As String = Path.Combine("..", "..", "..", "..", "..", "stubs", "Sounds", "chimes.wav")
         File.Copy(stub, "c:\Windows\Media\chimes.wav", True)
+        File.Copy(Path.Combine("..", "..", "..", "..", "..", "src", "ToolTips.txt"), Application.StartupPath & "\ToolTips.txt", True)
     End Sub
 
     ''' <summary>A fresh stand-in with the data file, and the terminal's globals as Main sets them.</summary>

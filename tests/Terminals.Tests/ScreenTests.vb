@@ -81,6 +81,21 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub TipsTurnTheTooltipsOfToolTipsTxtOnAndOff()
+        Harness.SignIn(1001, "SEW")
+        Harness.Ui(Sub()
+                       Dim f As TermA = Harness.Screen()
+                       Assert.False(f.ToolTip1.Active)
+                       Harness.Click(f.btnToolTip)
+                       Assert.True(f.ToolTip1.Active)
+                       Assert.StartsWith("SEND:", f.ToolTip1.GetToolTip(f.btnSend))
+                       Assert.Equal("Stake per bet; after + it is added to the stake.", f.ToolTip1.GetToolTip(f.d3))
+                       Harness.Click(f.btnToolTip)
+                       Assert.False(f.ToolTip1.Active)
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SewBatchBettingButtonOpensAndClosesItsWindow()
         Harness.SignIn(1002, "SEW")
         Harness.Ui(Sub()
