@@ -64,7 +64,6 @@ Partial Public Class TermA
             Me.Controls.Add(soc)
             soc.BringToFront()
             soc.Location = bP11.Location
-            soc.Width = bP1.Left + bP1.Width - bP11.Left
             AddHandler soc.selectRace, AddressOf selectRaceDelegate
             AddHandler soc.selectPost, AddressOf selectPostDelegate
             AddHandler soc.selectWith, AddressOf selectWithDelegate

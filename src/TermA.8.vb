@@ -383,7 +383,7 @@ Partial Public Class TermA
     Private Sub btnVoucher_Click(sender As Object, e As EventArgs) Handles btnVoucher.Click
 
         If t.typ = "A" Then
-            If btnVoucher.BackColor = Color.Brown Then
+            If btnVoucher.BackColor = Color.Green Then
                 btnVoucher.BackColor = Color.FromArgb(30, 30, 30)
                 Me.Controls.Remove(voc)
             Else

@@ -80,6 +80,7 @@ Public Class OfficeTests
                        Dim f As TermA = Harness.Screen()
                        Harness.Click(f.btnVoucher)
                        Dim voc As ctlVoucher = f.Controls.OfType(Of ctlVoucher).Single
+                       Assert.True(f.ClientRectangle.Contains(voc.Bounds), voc.Bounds.ToString)
                        Dim shown = Harness.Answering(Sub() Harness.Click(voc.btnRequestVoucher))
                        Assert.Contains(shown, Function(m) m.Contains("Amount must be greater than 0"))
                        Dim printed As Integer = Harness.Pdfs()
@@ -94,6 +95,8 @@ Public Class OfficeTests
                        Harness.Answering(Sub() Harness.Click(voc.btnCashWithdrawl), True)
                        Assert.Equal(0, CashCurr)
                        Assert.Equal("0.00", wsd.GetBalance(50001).bal)
+                       Harness.Click(f.btnVoucher)
+                       Assert.Empty(f.Controls.OfType(Of ctlVoucher))
                    End Sub)
     End Sub
 

@@ -75,6 +75,16 @@ Public Class ScreenTests
                        Assert.Equal("Arsenal", soc.dgvSoccer.Rows(0).Cells(0).Value)
                        Assert.Equal("Luton", soc.dgvSoccer.Rows(5).Cells(2).Value)
                        Assert.Equal(f.bP11.Location, soc.Location)
+                       Assert.True(f.ClientRectangle.Contains(soc.Bounds))
+                       For Each c As Control In soc.Controls.Cast(Of Control).Where(Function(o) TypeOf o Is Button OrElse o.Name.StartsWith("labTeam"))
+                           Assert.True(c.Right <= soc.ClientSize.Width, c.Name)
+                       Next
+                       Harness.Click(soc.btnSoccerResults)
+                       Dim csr As ctlSoccerResults = soc.Controls.OfType(Of ctlSoccerResults).Single
+                       Dim x As Button = csr.btnCloseSoccerResults
+                       Assert.True(csr.Left + x.Left + x.Width \ 2 < soc.ClientSize.Width)
+                       Harness.Click(x)
+                       Assert.Empty(soc.Controls.OfType(Of ctlSoccerResults))
                        Harness.Click(f.btnSport1)
                        Assert.Empty(f.Controls.OfType(Of ctlSoccer))
                    End Sub)
