@@ -19,6 +19,8 @@ Namespace Rosnet
             prompt.Height = 40
             month.Location = New Point(0, 44)
             month.MaxSelectionCount = 1
+            ' Its own font: Mono draws no weekday names and no days with the dialogs' 8.25 pt one.
+            month.Font = New Font(FontFamily.GenericSansSerif, 12)
             Controls.Add(month)
             Controls.Add(prompt)
             Size = New Size(392, 384)

@@ -101,7 +101,8 @@ Public Class Wager
     ''' <summary>
     ''' The dividend of a win, place or show bet: each of its runners that finished first (win),
     ''' in the first two (place) or in the first three (show) pays that row's dividend per unit.
-    ''' Other pools pay nothing here.
+    ''' An exacta or trifecta whose combinations hold the winning order of its result row pays
+    ''' that row's dividend per unit. Other pools pay nothing here.
     ''' </summary>
     Private Function Dividend(ByVal b As transactioninfo) As Double
         Dim res As RaceResult = FindResult(b.tid, b.rac)
@@ -111,6 +112,10 @@ Public Class Wager
             Case "WN", "WIN" : places = 1
             Case "PL", "PLC" : places = 2
             Case "SH", "SHW" : places = 3
+            Case "EX", "TR"
+                Dim row As raceresultinfo = res.res.FirstOrDefault(Function(x) x.tps.ToUpper = b.tps.ToUpper)
+                If row Is Nothing OrElse Not Covers(b.txt, b.box, row.txt.Split("-"c)) Then Return 0
+                Return Math.Round(Val(row.pay) * b.dol, 2)
             Case Else : Return 0
         End Select
         Dim pay As Double = 0
@@ -122,6 +127,26 @@ Public Class Wager
             Next
         Next
         Return Math.Round(pay, 2)
+    End Function
+
+    ''' <summary>
+    ''' Whether a ticket's combinations hold the winning order, as the terminal counts them: legs
+    ''' split by "/", runners in a leg by ",", "#" (ALL) for every runner. KEY takes each place
+    ''' from its own leg; BOX takes the places in any order from one leg, or across two legs; a
+    ''' straight bet names the order in its one leg.
+    ''' </summary>
+    Private Shared Function Covers(ByVal txt As String, ByVal prm As String, ByVal won() As String) As Boolean
+        Dim legs()() As String = txt.Split("/"c).Select(Function(l) l.Split(","c).Select(Function(p) p.Trim).ToArray).ToArray
+        Dim has As Func(Of Integer, String, Boolean) = Function(i, p) i < legs.Length AndAlso (legs(i).Contains(p) OrElse legs(i).Contains("#"))
+        Select Case prm
+            Case "KEY"
+                Return Enumerable.Range(0, won.Length).All(Function(i) has(i, won(i)))
+            Case "BOX"
+                If legs.Length = 1 Then Return won.All(Function(p) has(0, p))
+                Return (has(0, won(0)) AndAlso has(1, won(1))) OrElse (has(1, won(0)) AndAlso Not has(0, won(0)) AndAlso has(0, won(1)))
+            Case Else
+                Return legs(0).Take(won.Length).SequenceEqual(won)
+        End Select
     End Function
 #End Region
 
@@ -194,6 +219,8 @@ Public Class Wager
             Dim c As raceinfo = Clone(r)
             c.dat = Today
             c.ptm = Today & " " & r.ptm
+            ' A soccer match's date (its empty dst) is the day of the program.
+            If String.IsNullOrEmpty(r.dst) Then c.dst = Today
             c.nrn = r.ent.Length
             c.ent = New runnersinfo() {Nothing}.Concat(r.ent).ToArray
             out.Add(c)
@@ -225,6 +252,9 @@ Public Class Wager
         If s Is Nothing Then Return New SoccerResults With {.exm = "no results"}
         s.exm = "success"
         s.nei = s.mei.Length
+        For Each m As SoccerResults.matchEventInfo In s.mei
+            m.dat = Today
+        Next
         Return s
     End Function
 
@@ -279,7 +309,7 @@ Public Class Wager
             bets.Add(New transactioninfo With {.exm = "success", .cmy = owner.cmy, .org = owner.org, .grp = owner.grp, .ven = owner.ven,
                 .lid = lid, .tid = bet.tid, .trk = bet.trk, .ser = bet.ser, .dat = bet.dat, .btm = bet.btm, .sig = bet.sig,
                 .rac = bet.rac, .exr = CSng(exr), .dol = bet.dol, .won = bet.won, .tps = bet.tps, .txt = bet.txt, .amt = bet.amt,
-                .sts = "open", .flg = 1, .spt = bet.spt, .cnt = bet.cnt, .cid = bet.cid, .bal = bal.ToString("0.00")})
+                .sts = "open", .flg = 1, .spt = bet.spt, .cnt = bet.cnt, .cid = bet.cid, .bal = bal.ToString("0.00"), .box = bet.prm, .vns = ""})
         End If
         Return bet
     End Function
@@ -301,7 +331,8 @@ Public Class Wager
         If cancel Then
             If Not IsOpen(b.tid, b.rac) Then Return New transactioninfo With {.exm = "RACE " & b.rac.ToString & " IS CLOSED, NO CANCEL"}
             b.sts = "cancelled" : b.rfd = b.amt : b.flg = 2
-            If t IsNot Nothing Then t.bal += b.amt Else v.bal += b.amt
+            ' The terminal's job b has it fetch its balance again on its next cycle.
+            If t IsNot Nothing Then t.bal += b.amt : t.job &= "b" Else v.bal += b.amt
         ElseIf Finished(b.tid, b.rac) Then
             b.pay = Dividend(b)
             If b.pay > 0 Then
@@ -315,6 +346,7 @@ Public Class Wager
             Return shown
         End If
         b.cdt = Today : b.ctm = DateTime.Now.ToString("HH:mm:ss")
+        b.ldx = lid : b.vns = ven
         b.bal = If(t IsNot Nothing, t.bal, v.bal).ToString("0.00")
         Return Clone(b)
     End Function
@@ -348,6 +380,7 @@ Public Class Wager
         v.bal = Math.Round(v.bal - pay, 2)
         v.pay += pay
         v.edt = DateTime.Now
+        v.ldx = lid
         Dim r As Voucher = Clone(v)
         r.pay = pay
         r.flg = If(pay > 0, 1, 2)

@@ -1,11 +1,15 @@
 ''' <summary>Bets built on the main screen, sent, cashed and cancelled through the stand-in.</summary>
 Public Class BetTests
 
-    ''' <summary>Performance, sport, Romford (race 3 is current), WIN, post and unit, as a clerk keys them.</summary>
-    Private Shared Function KeyWinBet(ByVal f As TermA, ByVal post As Button, ByVal unit As Button) As String
+    ''' <summary>Performance, sport, Romford (race 3 is current), pool, keys and unit, as a clerk keys them.</summary>
+    Private Shared Function KeyBet(ByVal f As TermA, ByVal pool As Button, ByVal unit As Button, ParamArray keys() As Button) As String
         Harness.Click(f.btnAllData)
         Harness.Romford(f)
-        Harness.Click(f.bP1) : Harness.Click(post) : Harness.Click(unit)
+        Harness.Click(pool)
+        For Each k As Button In keys
+            Harness.Click(k)
+        Next
+        Harness.Click(unit)
         Harness.Click(f.btnSet)
         Harness.Answering(Sub() Harness.Click(f.btnSend), True)
         Harness.Pump(500)
@@ -18,7 +22,7 @@ Public Class BetTests
         Harness.Ui(Sub()
                        Dim f As TermA = Harness.Screen()
                        Dim printed As Integer = Harness.Pdfs()
-                       Dim ser As String = KeyWinBet(f, f.b5, f.d4)
+                       Dim ser As String = KeyBet(f, f.bP1, f.d4, f.b5)
                        Assert.True(Harness.PrintedAfter(printed))
                        Assert.Equal(997, t.bal)
                        Assert.Equal(3, CashCurr)
@@ -43,15 +47,37 @@ Public Class BetTests
         Harness.SignIn(1001, "SEW")
         Harness.Ui(Sub()
                        Dim f As TermA = Harness.Screen()
-                       Dim ser As String = KeyWinBet(f, f.b2, f.d5)
+                       Dim ser As String = KeyBet(f, f.bP1, f.d5, f.b2)
                        Assert.Equal(4, CashCurr)
                        Harness.Click(f.btnCancelLastBet)
                        Harness.Answering(Sub() Harness.Click(f.btnCancel), True)
                        Assert.Equal(0, CashCurr)
                        Assert.Equal("1000.00", wsd.GetBalance(lid).bal)
+                       Harness.CallPriv(f, "GetCycleRecords")
+                       Harness.Pump()
+                       Assert.Equal("1000", f.labBalance.Text)
                        Harness.Click(f.btnCancelLastBet)
                        Harness.Answering(Sub() Harness.Click(f.btnCancel), True)
                        Assert.Equal(0, CashCurr)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExactaBoxWithTheWinningOrderIsPaidItsDividendAndAMissIsLost()
+        Dim server = Harness.SignIn(1001, "SEW")
+        Harness.Ui(Sub()
+                       Dim f As TermA = Harness.Screen()
+                       Dim hit As String = KeyBet(f, f.bP4, f.d2, f.b5, f.b2, f.T3)
+                       Dim miss As String = KeyBet(f, f.bP4, f.d2, f.b1, f.b3, f.T3)
+                       server.Started = server.Started.AddMinutes(-6)
+                       For Each ser As String In {hit, miss}
+                           f.txtTicket.Text = ser
+                           Harness.Answering(Sub() Harness.Click(f.btnSubmit), True)
+                       Next
+                       Assert.Equal(24.6, AccumPays, 2)
+                       Dim tx = wsd.GetTransactions(lid, t.org, t.grp, "", "")
+                       Assert.Equal({"paid", "lost"}, tx.trx.Select(Function(x) x.sts).ToArray)
+                       Assert.Equal({"5,2", "1,3"}, tx.trx.Select(Function(x) x.txt).ToArray)
                    End Sub)
     End Sub
 
@@ -168,8 +194,11 @@ Public Class BetTests
                        Harness.Click(soc.btnSoccerResults)
                        Dim csr As ctlSoccerResults = soc.Controls.OfType(Of ctlSoccerResults).Single
                        Assert.Equal("Arsenal", csr.lstResults.Items(0).SubItems(1).Text)
-                       Dim shown = Harness.Answering(Sub() Harness.Click(f.btnSoccerSlip))
+                       Assert.Equal(Date.Today.ToString("yyyy-MM-dd"), csr.labMatchResultDate.Text)
+                       Dim printed As Integer = Harness.Pdfs()
+                       Dim shown = Harness.Answering(Sub() Harness.Click(f.btnSoccerSlip), Harness.PrintPreviewed)
                        Assert.Contains(shown, Function(m) m.StartsWith("PREVIEW"))
+                       Assert.Contains("Match " & Date.Today.ToString("yyyy-MM-dd"), Harness.PrintedText(printed))
                    End Sub)
     End Sub
 

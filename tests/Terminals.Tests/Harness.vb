@@ -118,6 +118,10 @@ Public NotInheritable Class Harness
                                     End If
                                     If TypeOf f Is PrintPreviewDialog AndAlso f.Visible Then
                                         shown.Add("PREVIEW")
+                                        If n < replies.Length AndAlso TypeOf replies(n) Is Action(Of PrintPreviewDialog) Then
+                                            n += 1
+                                            DirectCast(replies(n - 1), Action(Of PrintPreviewDialog))(f)
+                                        End If
                                         f.Close()
                                         Exit For
                                     End If
@@ -185,11 +189,31 @@ Public NotInheritable Class Harness
                End Sub
     End Function
 
+    ''' <summary>Where the printer stand-in writes its PDF files.</summary>
+    Private Shared ReadOnly PdfDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+
     ''' <summary>The PDF files the printer stand-in has written so far.</summary>
     Public Shared Function Pdfs() As Integer
-        Dim dir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Return If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf").Length, 0)
+        Return If(Directory.Exists(PdfDir), Directory.GetFiles(PdfDir, "*.pdf").Length, 0)
     End Function
+
+    ''' <summary>The text of the newest page, once the printer stand-in has written more than n (pdftotext, from CUPS).</summary>
+    Public Shared Function PrintedText(ByVal n As Integer) As String
+        Assert.True(PrintedAfter(n))
+        Thread.Sleep(500)
+        Dim pdf As String = New DirectoryInfo(PdfDir).GetFiles("*.pdf").OrderBy(Function(x) x.LastWriteTimeUtc).Last.FullName
+        Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text As String = p.StandardOutput.ReadToEnd
+        p.WaitForExit()
+        Return text
+    End Function
+
+    ''' <summary>Prints the document a preview shows, as its print button would, on the printer stand-in.</summary>
+    Public Shared ReadOnly PrintPreviewed As New Action(Of PrintPreviewDialog)(Sub(p)
+                                                                                   p.Document.PrinterSettings.PrinterName = "TicketPrinter"
+                                                                                   p.Document.PrintController = New Printing.StandardPrintController
+                                                                                   p.Document.Print()
+                                                                               End Sub)
 
     ''' <summary>Waits until the printer stand-in has written more than n PDF files.</summary>
     Public Shared Function PrintedAfter(ByVal n As Integer) As Boolean

@@ -24,15 +24,17 @@ Public Class OfficeTests
                        Assert.Equal("Must End Shift", csh.labCash.Text)
                        Keys(csh, "btn", "0")
                        Harness.Click(csh.btnEndShift)
-                       Dim shown = Harness.Answering(Sub()
-                                                         Keys(csh, "btn", "100")
-                                                         Harness.Click(csh.btnStartShift)
-                                                         Assert.Equal(100, CashOpen)
-                                                         Assert.Equal(100, CashCurr)
-                                                         Keys(csh, "btn", "50") : Harness.Click(csh.btnDeposit)
-                                                         Keys(csh, "btn", "20") : Harness.Click(csh.btnWithdraw)
-                                                     End Sub)
-                       Assert.DoesNotContain(shown, Function(m) m.Contains("Register IS Empty"))
+                       Keys(csh, "btn", "100")
+                       Harness.Click(csh.btnStartShift)
+                       Assert.Equal(100, CashOpen)
+                       Assert.Equal(100, CashCurr)
+                       Keys(csh, "btn", "50") : Harness.Click(csh.btnDeposit)
+                       Dim printed As Integer = Harness.Pdfs()
+                       Keys(csh, "btn", "20") : Harness.Click(csh.btnWithdraw)
+                       Dim summary As String = Harness.PrintedText(printed)
+                       For Each line As String In {"Float\s+100.00", "Deposits\s+50.00", "WithDrawals\s+20.00", "Cash Drawer = 130.00"}
+                           Assert.Matches(line, summary)
+                       Next
                        Assert.Equal(130, CashCurr)
                        Assert.Equal("130.00", f.labCashCurr.Text)
                        Assert.Equal("30.00", f.labCashDiff.Text)
@@ -92,7 +94,9 @@ Public Class OfficeTests
                        Harness.Click(voc.btnBalance)
                        Assert.Equal("25.00", voc.labVoucherBalance.Text)
                        voc.labAmount.Text = ""
+                       printed = Harness.Pdfs()
                        Harness.Answering(Sub() Harness.Click(voc.btnCashWithdrawl), True)
+                       Assert.Matches("Cashed By\s*1001", Harness.PrintedText(printed))
                        Assert.Equal(0, CashCurr)
                        Assert.Equal("0.00", wsd.GetBalance(50001).bal)
                        Harness.Click(f.btnVoucher)
@@ -141,6 +145,11 @@ Public Class OfficeTests
                        Next
                        shown = Harness.Answering(Sub() Harness.Click(f.bX4), Harness.PickDates(day, day))
                        Assert.Contains(shown, Function(m) m.Contains("NO VOUCHERS RETURNED!"))
+                       For Each b As Button In {f.bX1, f.bX3}
+                           Dim printed As Integer = Harness.Pdfs()
+                           Harness.Answering(Sub() Harness.Click(b), Harness.PickDates(day, day), Harness.PrintPreviewed)
+                           Assert.Matches("(?m)^(\s+\d+\.\d\d){5}\s*$", Harness.PrintedText(printed))
+                       Next
                        shown = Harness.Answering(Sub() Harness.Click(f.bX2), False)
                        Assert.Equal(1, shown.Count)
                        For Each b As Button In {f.bX6, f.btnProgram, f.btnReg}
