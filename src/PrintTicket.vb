@@ -1712,7 +1712,7 @@ Public Class PrintTicket
                             sBeginAmount += Convert.ToDouble(a(3))
                             sWetTax += Convert.ToDouble(a(4))
                             sPayAmount += Convert.ToDouble(a(5))
-                            sRefundAmount += Convert.ToDouble(a(6))
+                            sRefundAmount += Convert.ToDouble(a(7))
                             sEndDate = Date.Parse(a(0))
                             sEndTime = a(1)
                     End Select

@@ -29,20 +29,21 @@ Public Class OfficeTests
                        Assert.Equal(100, CashOpen)
                        Assert.Equal(100, CashCurr)
                        Keys(csh, "btn", "50") : Harness.Click(csh.btnDeposit)
+                       f.CashRegisterAdd("100009", 0, 0, 0, 0, 4, 0)
                        Dim printed As Integer = Harness.Pdfs()
                        Keys(csh, "btn", "20") : Harness.Click(csh.btnWithdraw)
                        Dim summary As String = Harness.PrintedText(printed)
-                       For Each line As String In {"Float\s+100.00", "Deposits\s+50.00", "WithDrawals\s+20.00", "Cash Drawer = 130.00"}
+                       For Each line As String In {"Float\s+100.00", "Deposits\s+50.00", "WithDrawals\s+20.00", "Refunded\s+4.00", "Cash Drawer = 126.00"}
                            Assert.Matches(line, summary)
                        Next
                        Assert.Equal(130, CashCurr)
                        Assert.Equal("130.00", f.labCashCurr.Text)
                        Assert.Equal("30.00", f.labCashDiff.Text)
                        Dim reg() As String = File.ReadAllLines(AppPath & "\cash\cashRegister.txt")
-                       Assert.Equal({"Reset,100.00", "Deposit,50.00", "Withdrawl,20.00"}, reg.Select(Function(l) String.Join(",", l.Split(","c).Skip(2).Take(2))).ToArray)
+                       Assert.Equal({"Reset,100.00", "Deposit,50.00", "100009,0.00", "Withdrawl,20.00"}, reg.Select(Function(l) String.Join(",", l.Split(","c).Skip(2).Take(2))).ToArray)
                        Keys(csh, "btn", "80") : Harness.Click(csh.btnResetCashDrawer)
                        reg = File.ReadAllLines(AppPath & "\cash\cashRegister.txt")
-                       Assert.Equal({"Reset,80", "Deposit,50", "Withdrawl,20"}, reg.Select(Function(l) String.Join(",", l.Split(","c).Skip(2).Take(2))).ToArray)
+                       Assert.Equal({"Reset,80", "Deposit,50", "100009,0", "Withdrawl,20"}, reg.Select(Function(l) String.Join(",", l.Split(","c).Skip(2).Take(2))).ToArray)
                    End Sub)
     End Sub
 
