@@ -200,11 +200,15 @@ Public NotInheritable Class Harness
     ''' <summary>The text of the newest page, once the printer stand-in has written more than n (pdftotext, from CUPS).</summary>
     Public Shared Function PrintedText(ByVal n As Integer) As String
         Assert.True(PrintedAfter(n))
-        Thread.Sleep(500)
         Dim pdf As String = New DirectoryInfo(PdfDir).GetFiles("*.pdf").OrderBy(Function(x) x.LastWriteTimeUtc).Last.FullName
-        Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim text As String = p.StandardOutput.ReadToEnd
-        p.WaitForExit()
+        Dim text As String = ""
+        For i As Integer = 1 To 20
+            Thread.Sleep(500)
+            Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+            text = p.StandardOutput.ReadToEnd
+            p.WaitForExit()
+            If p.ExitCode = 0 AndAlso text.Trim <> "" Then Exit For
+        Next
         Return text
     End Function
 
