@@ -5,6 +5,7 @@ Public Class BetPad
     Private blnMoving As Boolean = False
     Private MouseDownX As Integer
     Private MouseDownY As Integer
+    Private blnDragged As Boolean = False
 
 #Region "CS_DROPSHADOW"
     'allows the form to get a bit of a shadow behind it
@@ -65,6 +66,7 @@ Public Class BetPad
 
     Private Sub moveImage_Click(sender As Object, e As System.EventArgs) Handles moveImage.Click
         ' Hiding keeps the typed amount, which the next show continues.
+        If blnDragged Then Exit Sub
         Me.Hide()
     End Sub
 
@@ -77,6 +79,7 @@ Public Class BetPad
     Private Sub LblHeader_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles moveImage.MouseDown, lblHeader.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             blnMoving = True
+            blnDragged = False
             MouseDownX = e.X
             MouseDownY = e.Y
         End If
@@ -90,6 +93,7 @@ Public Class BetPad
                 ' the offset from the grab point follows the cursor.
                 temp.X = Me.Location.X + (e.X - MouseDownX)
                 temp.Y = Me.Location.Y + (e.Y - MouseDownY)
+                If e.X <> MouseDownX OrElse e.Y <> MouseDownY Then blnDragged = True
                 Me.Location = temp
             End If
         End If
