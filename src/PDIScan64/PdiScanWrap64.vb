@@ -224,7 +224,7 @@ Public Class PdiScanWrap64
                                                                      ByVal SourceFileName As IntPtr)
 
     Public Declare Auto Sub PdGetErrorSourceFileLineNumber Lib "pdiscan64.dll" (ByVal ScanningHandle As IntPtr, _
-                                                                           ByVal SourceFileLineNumber As Integer)
+                                                                           ByRef SourceFileLineNumber As Integer)
 
     Public Declare Auto Function PdGetFirmwareInformation Lib "pdiscan64.dll" (ByVal ScanningHandle As IntPtr, _
                                                                           ByVal ScannerType As IntPtr, _
