@@ -20,7 +20,7 @@ Partial Class PrintTicket
         Me.Location = New System.Drawing.Point(300, 40)
         Me.Name = "PrintTicket"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.WindowsDefaultBounds
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.TopMost = True
         Me.ResumeLayout(False)
     End Sub
