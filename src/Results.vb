@@ -114,6 +114,8 @@ Public Class Results
                     ' The leading zero is dropped, e.g. "0.50" shows as ".50".
                     If di.tk(tdx).rc(o).rs(j).dol.StartsWith("0.") Then
                         str2 = di.tk(tdx).rc(o).rs(j).dol.Replace("0.", ".")
+                    Else
+                        str2 = di.tk(tdx).rc(o).rs(j).dol
                     End If
                 End If
                 lstresult.SubItems.Add(str & str2)
@@ -135,7 +137,7 @@ Public Class Results
                     lstresult.SubItems.Add("")
                     ' The continuation row leaves the first two visible columns blank so its text
                     ' lines up under the row above.
-                    lstresult.SubItems.Add(txt.Substring(41))
+                    lstresult.SubItems.Add(txt.Substring(40))
                     lstExotics.Items.Add(lstresult)
                 End If
 
