@@ -70,7 +70,10 @@ Partial Public Class TermA
         ' with whether csh is on the form.
         If btnCash.BackColor = Color.Brown Then
             btnCash.BackColor = Color.FromArgb(30, 30, 30)
+            RemoveHandler Me.csh.displayCash, AddressOf DisplayCash
+            RemoveHandler Me.csh.cashRegisterAdd, AddressOf CashRegisterAdd
             Me.Controls.Remove(Me.csh)
+            Me.csh.Dispose()
         Else
             btnCash.BackColor = Color.Brown
             Me.csh = New ctlCash
@@ -87,6 +90,7 @@ Partial Public Class TermA
         Try
             Dim req As System.Net.WebRequest = System.Net.WebRequest.Create(URL)
             Dim resp As System.Net.WebResponse = req.GetResponse
+            resp.Close()
         Catch ex As Exception
             Return False
         End Try
@@ -100,9 +104,10 @@ Partial Public Class TermA
             ' An empty serial is written as a fixed placeholder, so no log line has a blank serial
             ' field.
             If ser = "" Then ser = "NO SERIAL NUMBER"
-            Dim t As New IO.StreamWriter(AppPath & "\cash\cashRegister.txt", True)
-            t.WriteLine(dat & "," & tim & "," & ser & "," & amt.ToString("N") & "," & stx.ToString("N") & "," & pay.ToString("N") & "," & wtx.ToString("N") & "," & rfd.ToString("N") & "," & rtx.ToString("N"))
-            t.Close()
+            Using t As New IO.StreamWriter(AppPath & "\cash\cashRegister.txt", True)
+                t.WriteLine(dat & "," & tim & "," & ser & "," & amt.ToString("N") & "," & stx.ToString("N") & "," & pay.ToString("N") & "," & wtx.ToString("N") & "," & rfd.ToString("N") & "," & rtx.ToString("N"))
+                t.Close()
+            End Using
         Catch ex As IO.IOException
             displayMessage("CASH REGISTER ENTRY ERROR", errorMessageDelaySeconds)
         End Try
@@ -138,30 +143,31 @@ Partial Public Class TermA
         Try
             ' One append-only file per reply date; each line is positional and pipe-separated, so
             ' field order must not change.
-            Dim t As New StreamWriter(AppPath & "\sync\" & "TRX" & r.dat & ".txt", True)
-            If inVoucherMode = True Then
-                ' The first field is the voucher id in voucher mode, otherwise the terminal's lid.
-                tex = vid.ToString
-            Else
-                tex = modMain.t.lid.ToString
-            End If
-            tex += "|" & r.tid
-            tex += "|" & r.ser
-            tex += "|" & r.dat
-            tex += "|" & r.btm
-            tex += "|" & r.sig
-            tex += "|" & r.rac.ToString
-            tex += "|" & modMain.t.exr.ToString("N")
-            tex += "|" & r.dol.ToString("N")
-            tex += "|" & r.won.ToString
-            tex += "|" & r.tps
-            tex += "|" & r.txt
-            tex += "|" & r.amt.ToString("N")
-            tex += "|" & r.stx.ToString("N")
-            tex += "|" & r.spt
-            t.WriteLine(tex)
-            t.Close()
-        Catch ex As FieldAccessException
+            Using t As New StreamWriter(AppPath & "\sync\" & "TRX" & r.dat & ".txt", True)
+                If inVoucherMode = True Then
+                    ' The first field is the voucher id in voucher mode, otherwise the terminal's lid.
+                    tex = vid.ToString
+                Else
+                    tex = modMain.t.lid.ToString
+                End If
+                tex += "|" & r.tid
+                tex += "|" & r.ser
+                tex += "|" & r.dat
+                tex += "|" & r.btm
+                tex += "|" & r.sig
+                tex += "|" & r.rac.ToString
+                tex += "|" & modMain.t.exr.ToString("N")
+                tex += "|" & r.dol.ToString("N")
+                tex += "|" & r.won.ToString
+                tex += "|" & r.tps
+                tex += "|" & r.txt
+                tex += "|" & r.amt.ToString("N")
+                tex += "|" & r.stx.ToString("N")
+                tex += "|" & r.spt
+                t.WriteLine(tex)
+                t.Close()
+            End Using
+        Catch ex As IOException
             displayMessage("TRANSACTIONS REGISTER ENTRY", errorMessageDelaySeconds)
         End Try
     End Sub
