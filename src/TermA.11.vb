@@ -12,19 +12,19 @@ Partial Public Class TermA
         Dim num, num2, num3, num4 As String
         Dim i, NumCount, Iterations, X1, X2, x3, X4 As Int32
         Dim bets As Int32
-        Dim trr(10) As String
+        Dim trr(13) As String
         Dim tr() As String
         Dim MultRas As Boolean = False
 
         BetCount = 0
 
         'store numbers from TextBox into array
-        For i = 1 To 10
+        For i = 1 To 13
             ' Unused legs must be "" rather than Nothing, so that reading Length on them below
             ' does not fail.
             trr(i) = ""
         Next
-        ' trr has slots 0 to 10 and slot 0 is unused, so txt may hold at most ten legs.
+        ' trr has slots 0 to 13 and slot 0 is unused, so txt may hold at most thirteen legs.
         tr = txt.Split("/")
         Dim itemcntr As Int32 = tr.GetUpperBound(0)
         For i = 0 To itemcntr
