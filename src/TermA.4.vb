@@ -134,9 +134,9 @@ Partial Public Class TermA
         ' Nothing.
         bSel(1) = T1
         bSel(2) = T2
-        bSel(3) = T2
-        bSel(4) = T3
-        bSel(5) = T4
+        bSel(3) = T3
+        bSel(4) = T4
+        bSel(5) = T5
 
         ' bKey slots 1 to 41 match the bound of 41, which is the same bound as Scratch and Runner.
         bKey(1) = b1
