@@ -295,7 +295,7 @@ Partial Public Class TermA
     End Sub
 
     Private Sub showText(ByVal a As String)
-        If Me.Text = Nothing Then
+        If a = Nothing Then
             lstMarkReader.Items.Clear()
         Else
             lstMarkReader.Items.Add(a)
@@ -500,15 +500,9 @@ Partial Public Class TermA
         Dim a As Integer
         Try
             ' IndexOf gives -1 for an unknown track, and reserved slot 0 is skipped, so both cases
-            ' do nothing. With the high set showing, slot 20 maps to button bTrk(2).
+            ' do nothing. Slot a is shown on bTrk(a), in either button set.
             a = trkArray.IndexOf(n)
-            If a > 0 Then
-                If a > 18 And TrackSetHigh Then
-                    bTrk(a - 18).ForeColor = Color.Brown
-                Else
-                    bTrk(a).ForeColor = Color.Brown
-                End If
-            End If
+            If a > 0 Then bTrk(a).ForeColor = Color.Brown
         Catch ex As Exception
             Call displayMessage("TRACK DONE DELEGATE ERROR", errorMessageDelaySeconds)
         End Try
@@ -520,13 +514,7 @@ Partial Public Class TermA
             ' Same slot-to-button mapping as doneDelegate, but greys the button instead of
             ' colouring it brown.
             a = trkArray.IndexOf(n)
-            If a > 0 Then
-                If a > 18 And TrackSetHigh Then
-                    bTrk(a - 18).ForeColor = Color.FromArgb(140, 140, 140)
-                Else
-                    bTrk(a).ForeColor = Color.FromArgb(140, 140, 140)
-                End If
-            End If
+            If a > 0 Then bTrk(a).ForeColor = Color.FromArgb(140, 140, 140)
         Catch ex As Exception
             Call displayMessage("RACE 0 DELEGATE ERROR", errorMessageDelaySeconds)
         End Try
