@@ -366,6 +366,7 @@ Partial Public Class TermA
                 tdx = trkSelect.tda
 
             End If
+            trkSelect.Dispose()
             If tdx = 0 Then
                 toteQuadpot = False
                 Exit Function
@@ -565,6 +566,7 @@ Partial Public Class TermA
                 tdx = trkSelect.tda
 
             End If
+            trkSelect.Dispose()
             If tdx = 0 Then
                 toteScoop6 = False
                 Exit Function
