@@ -458,13 +458,14 @@ Partial Public Class TermA
             ' nothing.
             Dim idx As Integer = CType(sender.Tag, Integer)
 
-            Dim MyFont As Font = New Font("Arial", 7.0F, FontStyle.Regular, GraphicsUnit.Point)
+            Using MyFont As Font = New Font("Arial", 7.0F, FontStyle.Regular, GraphicsUnit.Point)
 
-            If (pmuA.Count > 0) And (idx <= pmuA.Count) Then
-                min = "UNIT " & pmuA(idx - 1) & "  STAKE " & pmbA(idx - 1)
+                If (pmuA.Count > 0) And (idx <= pmuA.Count) Then
+                    min = "UNIT " & pmuA(idx - 1) & "  STAKE " & pmbA(idx - 1)
 
-                e.Graphics.DrawString(min, MyFont, Brushes.Green, 1, 1)
-            End If
+                    e.Graphics.DrawString(min, MyFont, Brushes.Green, 1, 1)
+                End If
+            End Using
         End If
     End Sub
 End Class
