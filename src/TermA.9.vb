@@ -61,9 +61,9 @@ Partial Public Class TermA
                         If di.tk(i).spt = spt And (di.tk(i).sig = sig Or di.tk(i).sig = "T") Then
                             z = z + 1
                             ' z counts every track matching sport and signal, including ones the
-                            ' POTS test then skips, so the limit applies to matches, not to
-                            ' buttons shown; at most 35 of the 36 buttons are ever filled.
-                            If z < 36 Then
+                            ' POTS test then skips; the limit applies to buttons shown (zt), and
+                            ' at most 35 of the 36 buttons are ever filled.
+                            If zt < 35 Then
                                 ' rt is upper-cased, so this finds POTS in any casing even though
                                 ' IndexOf ignores Option Compare Text.
                                 If rt.IndexOf("POTS") >= 0 Then
@@ -87,7 +87,7 @@ Partial Public Class TermA
                         rt = di.tk(i).trk.ToUpper
                         If di.tk(i).spt = spt And (di.tk(i).sig = sig Or di.tk(i).sig = "T") Then
                             z = z + 1
-                            If z < 36 Then
+                            If zt < 35 Then
                                 If rt.IndexOf("POTS") < 0 Then
                                     trkArray.Add(di.tk(i).tdx)
                                     zt = zt + 1
@@ -299,57 +299,60 @@ Partial Public Class TermA
         Dim tmb As TimeSpan
         Dim rdx As Integer, bgc As Color
         ' Stopping the timer first keeps the DoEvents calls from delivering another tick into this
-        ' method while it runs; it restarts only at the end.
+        ' method while it runs; it restarts at the end, even when this method throws.
         GDtimerA.Stop()
-        If GDtimerA.Interval < 40000 Then
-            Me.Controls.Remove(lod) : lod.Dispose()
-            firstCycle = True
-            Try
-                ba = New MeldeVik.balance
-                ba = wsd.GetBalance(lid)
-                t.bal = ba.bal
-                DisplayBalance()
+        Try
+            If GDtimerA.Interval < 40000 Then
+                Me.Controls.Remove(lod) : lod.Dispose()
+                firstCycle = True
+                Try
+                    ba = New MeldeVik.balance
+                    ba = wsd.GetBalance(lid)
+                    t.bal = ba.bal
+                    DisplayBalance()
+                    GetWASPTracks()
+                    If dat = "" Then
+                        displayMessage("NO TRACKS RECIEVED", errorMessageDelaySeconds)
+                    Else
+                        ' DateTime.Parse uses the current culture; an unparseable dat throws here and
+                        ' is reported as GET BALANCE FAILED.
+                        que.labBetQueue.Text = "BET QUEUE   " & DateTime.Parse(dat).ToString("yyyy-MM-dd")
+
+                    End If
+
+                    ' Reached only when balance and tracks loaded without an exception; otherwise the
+                    ' interval stays under 40000 and the next tick runs this first-cycle branch again.
+                    GDtimerA.Interval = 40000
+                Catch ex As Exception
+                    getBalanceError = True
+                    displayMessage("GET BALANCE FAILED", errorMessageDelaySeconds)
+
+                End Try
+
+            Else
+                firstCycle = False
+                getBalanceError = False
                 GetWASPTracks()
-                If dat = "" Then
-                    displayMessage("NO TRACKS RECIEVED", errorMessageDelaySeconds)
-                Else
-                    ' DateTime.Parse uses the current culture; an unparseable dat throws here and
-                    ' is reported as GET BALANCE FAILED.
-                    que.labBetQueue.Text = "BET QUEUE   " & DateTime.Parse(dat).ToString("yyyy-MM-dd")
-
-                End If
-
-                ' Reached only when balance and tracks loaded without an exception; otherwise the
-                ' interval stays under 40000 and the next tick runs this first-cycle branch again.
-                GDtimerA.Interval = 40000
-            Catch ex As Exception
-                getBalanceError = True
-                displayMessage("GET BALANCE FAILED", errorMessageDelaySeconds)
-
-            End Try
-
-        Else
-            firstCycle = False
-            getBalanceError = False
-            GetWASPTracks()
-            rdx = tdx : GetWASPRaces(rdx)
-        End If 'end if state interval
-        RaceStatus()
-        If dat <> "" Then
-            Dim c As DateTime = DateTime.Now
-            Dim today As DateTime = c.Date
-            Dim compareDate As DateTime = DateTime.Parse(dat)
-            tmb = compareDate.Subtract(today)
+                rdx = tdx : GetWASPRaces(rdx)
+            End If 'end if state interval
+            RaceStatus()
+            If dat <> "" Then
+                Dim c As DateTime = DateTime.Now
+                Dim today As DateTime = c.Date
+                Dim compareDate As DateTime = DateTime.Parse(dat)
+                tmb = compareDate.Subtract(today)
 
 
-            ' Days truncates toward zero, so only a service date two or more whole days after the
-            ' PC's date warns; one day ahead, or a PC date later than the service date, gives 1 or
-            ' less and no message.
-            If tmb.Days > 1 Then displayMessage("CONTACT SUPERVISOR:- CHECK THIS COMPUTERS DATE/TIME", 5)
-        End If
-        GDtimerA.Start()
-        labBalance.BackColor = Color.Black
-        Application.DoEvents()
+                ' Days truncates toward zero, so only a service date two or more whole days after the
+                ' PC's date warns; one day ahead, or a PC date later than the service date, gives 1 or
+                ' less and no message.
+                If tmb.Days > 1 Then displayMessage("CONTACT SUPERVISOR:- CHECK THIS COMPUTERS DATE/TIME", 5)
+            End If
+        Finally
+            GDtimerA.Start()
+            labBalance.BackColor = Color.Black
+            Application.DoEvents()
+        End Try
     End Sub
 
 End Class
