@@ -37,6 +37,8 @@ Public Class ctlOblanix
                 dgvOblanix.DataSource = Nothing
                 dgvOblanix.ForeColor = Color.Black
 
+                dgvOblanix.AutoGenerateColumns = True
+                dgvOblanix.Columns.Clear()
                 dgvOblanix.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
                 Dim bdy As New List(Of oblanix)
 
@@ -241,19 +243,25 @@ Public Class ctlOblanix
                         atgtsn = dr("ATGTSN").ToString
                         cdol = dr("ComboPrice").ToString
                         ' Double.Parse and "N" both use the current culture. For example, 1234.5
-                        ' becomes "1,234.50" under en-US. A DBNull value gives an empty string
-                        ' here, which throws.
-                        ctr = Double.Parse(cdol)
-                        cdol = ctr.ToString("N")
+                        ' becomes "1,234.50" under en-US. A DBNull price, pay or refund is left
+                        ' as an empty string.
+                        If Not IsDBNull(dr("ComboPrice")) Then
+                            ctr = Double.Parse(cdol)
+                            cdol = ctr.ToString("N")
+                        End If
                         bamt = dr("BetAmount").ToString
                         ctr = Double.Parse(bamt)
                         bamt = ctr.ToString("N")
                         pay = dr("Pay").ToString
-                        ctr = Double.Parse(pay)
-                        pay = ctr.ToString("N")
+                        If Not IsDBNull(dr("Pay")) Then
+                            ctr = Double.Parse(pay)
+                            pay = ctr.ToString("N")
+                        End If
                         ref = dr("Refund").ToString
-                        ctr = Double.Parse(ref)
-                        ref = ctr.ToString("N")
+                        If Not IsDBNull(dr("Refund")) Then
+                            ctr = Double.Parse(ref)
+                            ref = ctr.ToString("N")
+                        End If
                         bdy.Add(New oblanixBets(trkcode, trkdescription, extfileid, cupbrc, atgtsn, cdol, bamt, pay, ref))
                      Next
                 End If
@@ -263,7 +271,9 @@ Public Class ctlOblanix
             ' keeps its new columns but shows no rows.
             dgvOblanix.DataSource = bdy
 
-        Catch : End Try
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "View Bet History")
+        End Try
 
         Me.Cursor = Cursors.Default
     End Sub

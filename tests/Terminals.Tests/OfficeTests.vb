@@ -121,6 +121,8 @@ Public Class OfficeTests
                        Harness.Answering(Sub() Harness.Click(ob.btnOblanixBets), Harness.PickDates(Date.Today, Date.Today))
                        Assert.Equal(1, ob.dgvOblanix.Rows.Count)
                        Assert.Equal("Romford", ob.dgvOblanix.Rows(0).Cells(1).Value)
+                       ob.getOblanixBalance()
+                       Assert.Contains(ob.dgvOblanix.Rows.Cast(Of DataGridViewRow), Function(r) "Balance".Equals(r.Cells(0).Value) AndAlso "250.00".Equals(r.Cells(1).Value))
                        Dim shown = Harness.Answering(Sub() Harness.Click(ob.btnOblanixHistory), Harness.PickDates(Date.Today, Date.Today))
                        Assert.Contains("PREVIEW", shown)
                    End Sub)
