@@ -79,6 +79,8 @@ Public Class ctlSoccer
         objGraphics.Clear(Color.Black)
         objGraphics.DrawLine(Pens.Green, 0, 0, bitmap_temp.Width - 1, bitmap_temp.Height - 1)
         bitmap_temp.Save(a, System.Drawing.Imaging.ImageFormat.Png)
+        objGraphics.Dispose()
+        bitmap_temp.Dispose()
     End Sub
     ''' <summary>
     ''' Column 0 holds team A, column 1 the leg number and column 2 team B. propClick colours cells
@@ -155,6 +157,7 @@ Public Class ctlSoccer
         teamB = New ArrayList
 
         Me.Controls.Remove(csr)
+        If csr IsNot Nothing Then csr.Dispose()
 
         setupSoccerGrid()
 
@@ -264,8 +267,8 @@ Public Class ctlSoccer
                 leg.Add(0)
             Next
         End If
-        changeSoccerRace(1)
         nSoc = 0
+        changeSoccerRace(1)
 
     End Sub
     Private Sub changeSoccerRace(ByVal r As Integer)
@@ -529,7 +532,9 @@ Public Class ctlSoccer
     Private Sub btnSoccerResults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSoccerResults.Click
 
         ' Each click builds a new results overlay over the whole control at 0,0, for
-        ' sportRaceNumber (1 or 7 when there are two pools).
+        ' sportRaceNumber (1 or 7 when there are two pools). The overlay closed before is released
+        ' here, not in its own close click.
+        If csr IsNot Nothing Then csr.Dispose()
         csr = New ctlSoccerResults
         AddHandler csr.soccerResultsControlHide, AddressOf soccerResultsControlHideDelegate
         Me.Controls.Add(csr)
