@@ -27,10 +27,24 @@ Public Class ctlSoccerResults
 
         s = wsd.GetSoccerResults(di.tk(tdx).tid)
 
-        ' With no events, only a "NO RESULT" row is added. The detail labels keep whatever the
-        ' previous call set.
+        ' With no events, only a "NO RESULT" row is added and the detail labels are blanked.
         If s.nei = 0 Then
             labMatchResultDate.Text = Nothing
+            labCom.Text = Nothing
+            labMatch.Text = Nothing
+            labLeagueTitle.Text = Nothing
+            labResults.Text = Nothing
+            labBetType.Text = Nothing
+            labDividend.Text = Nothing
+            labGross.Text = Nothing
+            labNet.Text = Nothing
+            labTickets.Text = Nothing
+            labRe2.Text = Nothing
+            labDv2.Text = Nothing
+            labGr2.Text = Nothing
+            labNe2.Text = Nothing
+            labTk2.Text = Nothing
+            labStatus.Text = Nothing
             ' The first column is 1 pixel wide, so row text stays empty and values go into the
             ' subitems.
             lvi = New ListViewItem
@@ -47,7 +61,7 @@ Public Class ctlSoccerResults
 
             ' Option Compare Text makes this match case-insensitive.
             If cmy = "ATR" Then
-                labMatchResultDate.Text = Date.Parse(CStr(date1)).ToString("dd-MM-yyyy")
+                labMatchResultDate.Text = date1.ToString("dd-MM-yyyy")
             Else
                 labMatchResultDate.Text = date1.ToString("yyyy-MM-dd")
             End If
