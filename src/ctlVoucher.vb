@@ -81,7 +81,7 @@ Public Class ctlVoucher
         If Qa.Answer("SELECT DATE RANGE", Qax.Presets.twoDatesOK, "Print Voucher Transaction History", 600, 20, 408, 496) = False Then Exit Sub
 
         Dim part() As String = txtScan.Text.Split(" ")
-        If part.Length = 1 Then
+        If part.Length < 3 Then
             labVoucherError.Text = "Scan Voucher first.!"
             Exit Sub
         End If
@@ -119,14 +119,12 @@ Public Class ctlVoucher
         Dim cid As Long
         Dim amount As Double = 0
         Dim part() As String = txtScan.Text.Split(" ")
-        If part.Length = 1 Then
+        If part.Length < 3 OrElse Not Long.TryParse(part(1), nid) OrElse Not Long.TryParse(part(2), cid) Then
             labVoucherBalance.Text = "Scan voucher please."
             Exit Sub
         Else
             labVoucherBalance.Text = ""
         End If
-        nid = Long.Parse(part(1))
-        cid = Long.Parse(part(2))
 
 
         ' Both ids must be non-zero. And evaluates both sides.
@@ -172,7 +170,11 @@ Public Class ctlVoucher
     Private Sub btnBalance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBalance.Click
         If txtScan.Text.Length > 0 Then
             Dim part() As String = txtScan.Text.Split(" ")
-            Dim nid As Long = Long.Parse(part(1))
+            Dim nid As Long
+            If part.Length < 2 OrElse Not Long.TryParse(part(1), nid) Then
+                labVoucherBalance.Text = "Scan voucher please."
+                Exit Sub
+            End If
             ba = New MeldeVik.balance
             ba = wsd.GetBalance(nid)
             labVoucherBalance.Text = ba.bal.ToString
@@ -183,11 +185,9 @@ Public Class ctlVoucher
         Dim nid As Long
         Dim cid As Long
         Dim part() As String = txtScan.Text.Split(" ")
-        If part.Length = 1 Then
+        If part.Length < 3 OrElse Not Long.TryParse(part(1), nid) OrElse Not Long.TryParse(part(2), cid) Then
             Exit Sub
         End If
-        nid = Long.Parse(part(1))
-        cid = Long.Parse(part(2))
         If Not nid = 0 And Not cid = 0 Then
             labVoucherBalance.Text = wsd.resolveW2gTransaction(nid, cid)
         End If
@@ -195,12 +195,11 @@ Public Class ctlVoucher
 
     Private Sub btnFindW2gTransaction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindW2gTransaction.Click
         Dim part() As String = txtScan.Text.Split(" ")
-        If part.Length = 1 Then Exit Sub
         Dim i As Integer = 0
         Dim br As MeldeVik.BetReply
         Dim tr As New MeldeVik.Transactions
-        Dim nid As Long = Long.Parse(part(1))
-        Dim cid As Long = Long.Parse(part(2))
+        Dim nid, cid As Long
+        If part.Length < 3 OrElse Not Long.TryParse(part(1), nid) OrElse Not Long.TryParse(part(2), cid) Then Exit Sub
         If Not nid = 0 And Not cid = 0 Then
             tr = wsd.findW2gTransactions(cid)
             If tr.ntx > 0 Then

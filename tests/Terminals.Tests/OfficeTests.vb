@@ -94,6 +94,10 @@ Public Class OfficeTests
                        Assert.True(Harness.PrintedAfter(printed))
                        Harness.Click(voc.btnBalance)
                        Assert.Equal("25.00", voc.labVoucherBalance.Text)
+                       voc.txtScan.Text = "v 50001"
+                       Harness.Click(voc.btnCashWithdrawl)
+                       Assert.Equal("Scan voucher please.", voc.labVoucherBalance.Text)
+                       voc.txtScan.Text = "v 50001 700001"
                        voc.labAmount.Text = ""
                        printed = Harness.Pdfs()
                        Harness.Answering(Sub() Harness.Click(voc.btnCashWithdrawl), True)
