@@ -165,8 +165,8 @@ Module modMain
                             vloc = Qa.TextOut.ToUpper.Trim
                             If vloc.ToLower.EndsWith("a") Or vloc.ToLower.EndsWith("b") Or vloc.ToLower.EndsWith("c") Then
                                 shop = wsd.GetTerminalShop("-" & vloc)
-                                SignedIn = True
                                 If SetTerminalFlag(1) = "success" Then
+                                    SignedIn = True
                                     lid = shop.trm.lid
                                     isNew = True
                                     Exit Do
@@ -182,6 +182,7 @@ Module modMain
                     End If
                 End If
             ElseIf clickOncePath = "ATR" Then
+                cmy = clickOncePath
                 wsd.Url = "http://" & cmy & ".wagerhost.example/ws" & cmy & ".asmx"
                 vans = "||ENTER SHOP NUMBER AND LETTER a,b or c"
                 Do
@@ -189,8 +190,8 @@ Module modMain
                     vloc = Qa.TextOut.ToUpper.Trim
                     If vloc.ToLower.EndsWith("a") Or vloc.ToLower.EndsWith("b") Or vloc.ToLower.EndsWith("c") Then
                         shop = wsd.GetTerminalShop("-" & vloc)
-                        SignedIn = True
                         If SetTerminalFlag(1) = "success" Then
+                            SignedIn = True
                             lid = shop.trm.lid
                             isNew = True
                             Exit Do
@@ -450,7 +451,7 @@ Module modMain
                             If di.tk(vtdx).odd <> "n/a" Then
                                 vsa = di.tk(vtdx).odd.Split(",")
                                 vpls = vsa.Length
-                                If di.tk(vtdx).rc(di.tk(vtdx).crc).nrn <> vsa.Length Then vpls = di.tk(vtdx).rc(di.tk(vtdx).crc).nrn 'corrected by otb
+                                If di.tk(vtdx).rc(di.tk(vtdx).crc).nrn < vsa.Length Then vpls = di.tk(vtdx).rc(di.tk(vtdx).crc).nrn 'corrected by otb
                                 For vrn = 0 To vpls - 1
                                     If vsa(vrn).IndexOf("-") < 0 And vsa(vrn).IndexOf("SC") < 0 And vsa(vrn) <> "0" Then
                                         vsa(vrn) &= "-1"
@@ -820,6 +821,8 @@ Module modMain
                 sr.Close()
             Catch ex As FieldAccessException
                 MsgBox(ex.Message)
+            Finally
+                If sr IsNot Nothing Then sr.Close()
             End Try
         ElseIf a.ToUpper = "PUT" Then
             Try
@@ -854,6 +857,7 @@ Module modMain
                 Try
                     _img = Image.FromFile(AppPath & "\" & Ticket.LogoFile) 'throws exception if not exist
                     Ticket.Logo = ResizeImage(_img, getSize(Ticket.LogoSize), True)
+                    _img.Dispose()
                 Catch ex As Exception
                     MsgBox("LOGO FILE ERROR:- " & ex.Message)
                 End Try
@@ -1037,7 +1041,7 @@ Module modMain
         End Try
     End Function
     Public Function MetersToYards(ByVal m As String) As String
-        Dim x As Double = CType(m, Double) * 1.09136133
+        Dim x As Double = CType(m, Double) / 0.9144
         Return x.ToString("F2") 'return 2 decimals
     End Function
     Public Function YardsToMeters(ByVal yards As Double) As Double
@@ -1087,6 +1091,8 @@ Module modMain
                     _ip = _st2.IndexOf(".") : If _ip > 0 Then _st2 = _st2.Substring(0, _ip)
                     If len(_st2.Trim) = 1 Then _st2 = "0" & _st2
                     _st = _st1 & ":" & _st2
+                Else
+                    _st &= ":00"
                 End If
                 secmin = _st
             Else
