@@ -25,6 +25,8 @@ Public Class trackSelect
     ''' the dialog.
     ''' </summary>
     Dim pools As Boolean = False
+    Private Shared ReadOnly rowFont As New Font("Arial", 18, FontStyle.Bold)
+    Private Shared ReadOnly statusFont As New Font("Arial", 14, FontStyle.Italic)
     Protected Overrides ReadOnly Property CreateParams() As System.Windows.Forms.CreateParams
         Get
             Dim cp As CreateParams = MyBase.CreateParams
@@ -118,10 +120,10 @@ Public Class trackSelect
                                         it.ForeColor = Color.White
                                         it.Tag = di.tk(i).tdx.ToString
                                         it.UseItemStyleForSubItems = False
-                                        it.Font = New Font("Arial", 18, FontStyle.Bold)
+                                        it.Font = rowFont
                                         Dim si As New ListViewItem.ListViewSubItem()
                                         si.ForeColor = Color.Wheat
-                                        si.Font = New Font("Arial", 14, FontStyle.Italic)
+                                        si.Font = statusFont
                                         ' The first matching status wins, so finished and idle
                                         ' take priority over the minutes-to-post checks.
                                         If di.tk(i).dun = 1 Then
@@ -158,14 +160,14 @@ Public Class trackSelect
             If lstTracks.Items.Count = 0 Then
                 Dim it As New ListViewItem()
                 it.UseItemStyleForSubItems = False
-                it.Font = New Font("Arial", 18, FontStyle.Bold)
+                it.Font = rowFont
                 it.Text = "NO MATCHING POOL"
                 it.ForeColor = Color.Brown
                 Dim si As New ListViewItem.ListViewSubItem()
                 ' Shows the last code tried, which may be J4 or J6 for a JP request.
                 si.Text = tpx
                 si.ForeColor = Color.Wheat
-                si.Font = New Font("Arial", 14, FontStyle.Italic)
+                si.Font = statusFont
                 it.SubItems.Add(si)
                 lstTracks.Items.Add(it)
             Else
