@@ -62,9 +62,10 @@ Public Class webBrowser
 
     Private Sub btnSubm_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSubm.Click
         url = TextBox1.Text
-        If Not url.StartsWith("http://") Then
+        If Not url.StartsWith("http://", StringComparison.OrdinalIgnoreCase) AndAlso Not url.StartsWith("https://", StringComparison.OrdinalIgnoreCase) Then
             url = "http://" & TextBox1.Text
         End If
+        Process.Start(url)
     End Sub
 
     Private Sub btnHome_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHome.Click
