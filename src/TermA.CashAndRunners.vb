@@ -106,7 +106,6 @@ Partial Public Class TermA
             If ser = "" Then ser = "NO SERIAL NUMBER"
             Using t As New IO.StreamWriter(AppPath & "\cash\cashRegister.txt", True)
                 t.WriteLine(dat & "," & tim & "," & ser & "," & amt.ToString("N") & "," & stx.ToString("N") & "," & pay.ToString("N") & "," & wtx.ToString("N") & "," & rfd.ToString("N") & "," & rtx.ToString("N"))
-                t.Close()
             End Using
         Catch ex As IO.IOException
             displayMessage("CASH REGISTER ENTRY ERROR", errorMessageDelaySeconds)
@@ -165,7 +164,6 @@ Partial Public Class TermA
                 tex += "|" & r.stx.ToString("N")
                 tex += "|" & r.spt
                 t.WriteLine(tex)
-                t.Close()
             End Using
         Catch ex As IOException
             displayMessage("TRANSACTIONS REGISTER ENTRY", errorMessageDelaySeconds)

@@ -818,7 +818,6 @@ Module modMain
                     If tkuc = "TICKETROW8TEXT" Then Ticket.row8 = dx
                     If tkuc = "TICKETROW9TEXT" Then Ticket.row9 = dx
                 Loop
-                sr.Close()
             Catch ex As FieldAccessException
                 MsgBox(ex.Message)
             Finally
