@@ -111,6 +111,14 @@ Public Class ctlVoucher
 
 
 
+    ''' <summary>
+    ''' Reads the two ids of a voucher scan "v nid cid"; False when a part is missing or not a number.
+    ''' </summary>
+    Private Function ReadScan(ByRef nid As Long, ByRef cid As Long) As Boolean
+        Dim part() As String = txtScan.Text.Split(" ")
+        Return part.Length >= 3 AndAlso Long.TryParse(part(1), nid) AndAlso Long.TryParse(part(2), cid)
+    End Function
+
     Private Sub btnCashWithdrawl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCashWithdrawl.Click
         terminalCashOut()
     End Sub
@@ -118,8 +126,7 @@ Public Class ctlVoucher
         Dim nid As Long
         Dim cid As Long
         Dim amount As Double = 0
-        Dim part() As String = txtScan.Text.Split(" ")
-        If part.Length < 3 OrElse Not Long.TryParse(part(1), nid) OrElse Not Long.TryParse(part(2), cid) Then
+        If Not ReadScan(nid, cid) Then
             labVoucherBalance.Text = "Scan voucher please."
             Exit Sub
         Else
@@ -184,8 +191,7 @@ Public Class ctlVoucher
     Private Sub btnW2gUnLock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnW2gUnLock.Click
         Dim nid As Long
         Dim cid As Long
-        Dim part() As String = txtScan.Text.Split(" ")
-        If part.Length < 3 OrElse Not Long.TryParse(part(1), nid) OrElse Not Long.TryParse(part(2), cid) Then
+        If Not ReadScan(nid, cid) Then
             Exit Sub
         End If
         If Not nid = 0 And Not cid = 0 Then
@@ -194,12 +200,11 @@ Public Class ctlVoucher
     End Sub
 
     Private Sub btnFindW2gTransaction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindW2gTransaction.Click
-        Dim part() As String = txtScan.Text.Split(" ")
         Dim i As Integer = 0
         Dim br As MeldeVik.BetReply
         Dim tr As New MeldeVik.Transactions
         Dim nid, cid As Long
-        If part.Length < 3 OrElse Not Long.TryParse(part(1), nid) OrElse Not Long.TryParse(part(2), cid) Then Exit Sub
+        If Not ReadScan(nid, cid) Then Exit Sub
         If Not nid = 0 And Not cid = 0 Then
             tr = wsd.findW2gTransactions(cid)
             If tr.ntx > 0 Then
