@@ -307,8 +307,8 @@ Partial Public Class PrintReport
 
                             .DrawRectangle(Pens.Black, u1, v1, q, hd)
 
-                            If IsDate(di.tk(tdx).rc(1).dst) = True Then
-                                Dst = DateTime.Parse(di.tk(tdx).rc(1).dst)
+                            If IsDate(di.tk(G).rc(1).dst) = True Then
+                                Dst = DateTime.Parse(di.tk(G).rc(1).dst)
                             End If
 
                             If cmy = "ATR" Then
@@ -575,7 +575,7 @@ Partial Public Class PrintReport
                     cb = 50
                     ra = 100
 
-                    For b = 1 To di.tk(tdx).nrs
+                    For b = StartItem To EndItem
 
                         j = di.tk(tdx).rc(b).nrn
 
@@ -828,11 +828,13 @@ Partial Public Class PrintReport
                                     If R.Length > 40 Then
 
                                         x = .MeasureString(R.Substring(0, 40), f08)
+                                        .DrawString(R.Substring(0, 40), f08, System.Drawing.Brushes.Black, u + 90, S1)
+
+                                        x = .MeasureString(R.Substring(40), f08)
+                                        .DrawString(R.Substring(40), f08, System.Drawing.Brushes.Black, u + 90, S1 + f08.Height)
+
+                                    Else
                                         .DrawString(R, f08, System.Drawing.Brushes.Black, u + 90, S1)
-
-                                        x = .MeasureString(R.Substring(41), f08)
-                                        .DrawString(R, f08, System.Drawing.Brushes.Black, u + 90, S1 + f08.Height)
-
                                     End If
 
                                     R = di.tk(tdx).rc(c).rs(d).pay.Trim
@@ -2162,6 +2164,13 @@ Partial Public Class PrintReport
 
             Else
 
+                ' Resetting here means a second render, such as printing from the preview, starts
+                ' from zero instead of doubling the totals.
+                tAmt = 0.0
+                tPay = 0.0
+                tRfd = 0.0
+                tStx = 0.0
+                tWtx = 0.0
                 e.HasMorePages = False
                 Page = 0
                 StartItem = ItemCount * -1
@@ -2309,12 +2318,11 @@ Partial Public Class PrintReport
                     .DrawString("PIN", f06, System.Drawing.Brushes.Black, 930, v)
                     .DrawString("SDT", f06, System.Drawing.Brushes.Black, 720, v)
                     .DrawString("EDT", f06, System.Drawing.Brushes.Black, 805, v)
-                    .DrawString("NAM", f06, System.Drawing.Brushes.Black, 805, v)
                     .DrawString("AMT", f06, System.Drawing.Brushes.Black, 980, v)
                     .DrawString("PAY", f06, System.Drawing.Brushes.Black, 1030, v)
                     .DrawString("LID", f06, System.Drawing.Brushes.Black, 640, v)
                     .DrawString("LDX", f06, System.Drawing.Brushes.Black, 680, v)
-                    .DrawString("FLG", f06, System.Drawing.Brushes.Black, 680, v)
+                    .DrawString("FLG", f06, System.Drawing.Brushes.Black, 1070, v)
 
                     v += f06.Height + 2
 
@@ -2331,12 +2339,18 @@ Partial Public Class PrintReport
                         b1 += 1
                         v += f08.Height
 
-                        b = vs.vcr(a).cid
+                        b = vs.vcr(a).vid
                         .DrawString(b, f07, System.Drawing.Brushes.Black, 0, v)
 
-                        y = vs.vcr(a).lid
+                        y = vs.vcr(a).cid
                         b = y.ToString
                         .DrawString(b, f07, System.Drawing.Brushes.Black, 600, v)
+
+                        b = vs.vcr(a).lid.ToString
+                        .DrawString(b, f07, System.Drawing.Brushes.Black, 640, v)
+
+                        b = vs.vcr(a).ldx.ToString
+                        .DrawString(b, f07, System.Drawing.Brushes.Black, 680, v)
 
                         ' ATR shows day-first dates and other communities show month-first dates,
                         ' both with 24-hour time.
@@ -2373,6 +2387,9 @@ Partial Public Class PrintReport
                         b = z.ToString
                         x = .MeasureString(b, f07)
                         .DrawString(b, f07, System.Drawing.Brushes.Black, 1060 - x.Width, v)
+
+                        b = vs.vcr(a).flg.ToString
+                        .DrawString(b, f07, System.Drawing.Brushes.Black, 1070, v)
 
                     Next
 

@@ -510,14 +510,14 @@ Partial Public Class TermA
     Private Sub txtTicket_TextChanged(sender As Object, e As EventArgs) Handles txtTicket.TextChanged
         Dim t As String = txtTicket.Text
         ' Only text starting with "v" (any case) and exactly 14 characters long switches voucher
-        ' mode on. The id is the second space-separated part, and vid stays 0 if it does not
-        ' parse.
+        ' mode on. The id is the second space-separated part, and vid is 0 if there is none or it
+        ' does not parse.
         If t.ToLower.StartsWith("v") Then
             If t.Length = 14 Then
                 inVoucherMode = True
                 btnXText.BackColor = Color.Brown
                 Dim teams() As String = txtTicket.Text.Split(" ")
-                Long.TryParse(teams(1), vid)
+                If teams.Length > 1 Then Long.TryParse(teams(1), vid) Else vid = 0
             End If
         Else
             btnXText.BackColor = Color.FromArgb(30, 30, 30)
@@ -616,6 +616,7 @@ Partial Public Class TermA
         s.spt = spt
         s.amt = amt
         s.bal = t.bal
+        Dim oSend As Terminals.sending = New Terminals.sending
         Try
             If inVoucherMode Then
                 ' A voucher bet is placed against the voucher id from the ticket box, any other
@@ -625,7 +626,6 @@ Partial Public Class TermA
             Else
                 ldd = t.lid
             End If
-            Dim oSend As Terminals.sending = New Terminals.sending
             Me.Controls.Add(oSend)
             oSend.BringToFront()
             oSend.Location = d12.Location
@@ -666,6 +666,7 @@ Partial Public Class TermA
                 ans = Qa.Answer(a, Qax.Presets.onlyOK, "", 600, 200, 408, 496)
             End If
         Catch ex As Exception
+            Me.Controls.Remove(oSend)
             displayMessage("SEND BET ERROR  " + s.txt, errorMessageDelaySeconds)
         End Try
 

@@ -108,6 +108,7 @@ Public Class ctlCash
             c = String.Empty
             d = String.Empty
             ven = String.Empty
+            Dim archived As Boolean = False
             'remove old cash drawer file and create new file
             If File.Exists(AppPath + "\cash\cashRegister.txt") Then
                 Dim f As New FileInfo(AppPath + "\cash\cashRegister.txt")
@@ -123,6 +124,7 @@ Public Class ctlCash
                             File.Copy(AppPath + "\cash\cashRegister.txt", (AppPath + "\cash\" + t.ven + x1(0) + x1(1).Replace(":", "") + ".txt"), True)
                             File.Delete(AppPath + "\cash\cashRegister.txt")
                             Thread.Sleep(1000)
+                            archived = True
                             ' On a new shift the old lines are not carried over; only the new
                             ' float is recorded, through the event.
                             If e = True Then
@@ -169,6 +171,17 @@ Public Class ctlCash
                         End If
                     End If
                 End If
+            End If
+            ' A missing or empty register, or one whose first line has no second field, has
+            ' nothing to archive, and a new shift still records its float.
+            If e = True And archived = False Then
+                modMain.CashCurr = n
+                labCash.Text = labCash.Text + " Float"
+                RaiseEvent cashRegisterAdd("Reset", CInt(n), 0, 0, 0, 0, 0)
+                modMain.CashOpen = n
+                cashPin = ""
+                RaiseEvent displayCash()
+                pntTicket.PrintRegistrySummary(0)
             End If
         Catch ex As Exception
             ans = Qa.Answer("CASH DRAWER RESET||ex:-" + ex.Message, Qax.Presets.onlyOK, "", 10, 10, 408, 496)
@@ -268,7 +281,7 @@ Public Class ctlCash
         'Start The Shift with a FLoat Amount
         If pinMode = True Then
             ' Enter is hidden whichever way this check goes, and only Load shows it again.
-            If cashPin = "1234" Then
+            If cashPin = CashDrawerPin Then
                 pinMode = False
                 pinOK = True
                 labCash.Text = "Enter Amount"

@@ -60,6 +60,7 @@ Module modMain
     Public pin As String = String.Empty 'ticket pasword required for cancel and redeem
     Public CashMode As String = String.Empty, CmyPath As String = String.Empty, RepFile As String = String.Empty, NoPreview As Boolean = False, errMsg As String = String.Empty, nPools As Int32 = 0, aPools As Int32 = 0 'pool allowed as defned by the SuperUser/Manager
     Public CashOpen As Double = 0, CashCurr As Double = 0, AccumBets As Double = 0, AccumPays As Double = 0 'Cash totals from Terminal file
+    Public CashDrawerPin As String = "1234" 'cash drawer access pin, CashPin in the Terminal file
     Public qsw As Boolean = False 'quick switch command to jump from reception/payout page to internets
     Public AppPath As String = String.Empty
 
@@ -165,9 +166,9 @@ Module modMain
                             vloc = Qa.TextOut.ToUpper.Trim
                             If vloc.ToLower.EndsWith("a") Or vloc.ToLower.EndsWith("b") Or vloc.ToLower.EndsWith("c") Then
                                 shop = wsd.GetTerminalShop("-" & vloc)
+                                lid = shop.trm.lid
                                 If SetTerminalFlag(1) = "success" Then
                                     SignedIn = True
-                                    lid = shop.trm.lid
                                     isNew = True
                                     Exit Do
                                 End If
@@ -190,9 +191,9 @@ Module modMain
                     vloc = Qa.TextOut.ToUpper.Trim
                     If vloc.ToLower.EndsWith("a") Or vloc.ToLower.EndsWith("b") Or vloc.ToLower.EndsWith("c") Then
                         shop = wsd.GetTerminalShop("-" & vloc)
+                        lid = shop.trm.lid
                         If SetTerminalFlag(1) = "success" Then
                             SignedIn = True
-                            lid = shop.trm.lid
                             isNew = True
                             Exit Do
                         End If
@@ -292,6 +293,7 @@ Module modMain
                             Case "CASHOPEN" : Double.TryParse(vda, CashOpen)
                             Case "CASHCURR" : Double.TryParse(vda, CashCurr)
                             Case "DEFAULTIMAGE" : DefaultImage = vda
+                            Case "CASHPIN" : CashDrawerPin = vda
                         End Select
                     End While
                     vsr.Close()
@@ -317,6 +319,7 @@ Module modMain
                 vwr.WriteLine("CashOpen= " & CashOpen.ToString)
                 vwr.WriteLine("CashCurr= " & CashCurr.ToString)
                 vwr.WriteLine("DefaultImage= " & DefaultImage)
+                vwr.WriteLine("CashPin = " & CashDrawerPin)
                 vwr.Close()
             Catch ex As FieldAccessException
                 MsgBox(ex.Message)

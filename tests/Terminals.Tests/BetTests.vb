@@ -151,6 +151,14 @@ Public Class BetTests
                        Assert.Contains(shown, Function(m) m.Contains("NO BET") AndAlso m.Contains("RACE 2 IS CLOSED"))
                        Assert.Equal(1000, t.bal)
                        Assert.Equal(0, CashCurr)
+                       Harness.Click(f.bRace3) : Harness.Click(f.bP1) : Harness.Click(f.b1) : Harness.Click(f.d3)
+                       Harness.Click(f.btnSet)
+                       Dim url As String = wsd.Url
+                       wsd.Url = "http://127.0.0.1:1/wsSEW.asmx"
+                       Harness.Click(f.btnSend)
+                       wsd.Url = url
+                       Assert.Contains("SEND BET ERROR", CType(Harness.GetPriv(f, "msg"), timedMsg).Message)
+                       Assert.Empty(f.Controls.OfType(Of sending))
                    End Sub)
     End Sub
 
@@ -167,6 +175,9 @@ Public Class BetTests
                        Assert.Equal("5.20", rst.lstWPS.Items(0).SubItems(3).Text)
                        Assert.Equal("Exacta", rst.lstExotics.Items(0).SubItems(2).Text)
                        Harness.Click(f.btnResult)
+                       Dim printed As Integer = Harness.Pdfs()
+                       Harness.Answering(Sub() Harness.Click(f.bX6), Harness.PrintPreviewed)
+                       Assert.Matches("Exacta\s+3-2\s+24.60", Harness.PrintedText(printed))
                        Harness.Click(f.btnScratch)
                        Dim scr As ctlScratch = f.Controls.OfType(Of ctlScratch).Single
                        Assert.Equal("4", scr.lstScratches.Items(0).SubItems(1).Text)

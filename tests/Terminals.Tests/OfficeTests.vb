@@ -44,6 +44,23 @@ Public Class OfficeTests
                        Keys(csh, "btn", "80") : Harness.Click(csh.btnResetCashDrawer)
                        reg = File.ReadAllLines(AppPath & "\cash\cashRegister.txt")
                        Assert.Equal({"Reset,80", "Deposit,50", "100009,0", "Withdrawl,20"}, reg.Select(Function(l) String.Join(",", l.Split(","c).Skip(2).Take(2))).ToArray)
+                       Keys(csh, "btn", "0") : Harness.Click(csh.btnEndShift)
+                       File.WriteAllText(AppPath & "\cash\cashRegister.txt", "")
+                       Keys(csh, "btn", "60") : Harness.Click(csh.btnStartShift)
+                       Assert.Equal(60, CashOpen)
+                       Assert.Equal("Reset,60.00", String.Join(",", File.ReadAllLines(AppPath & "\cash\cashRegister.txt").Single.Split(","c).Skip(2).Take(2)))
+                       File.AppendAllText(AppPath & "\Terminal.txt", "CashPin = 4321" & vbCrLf)
+                       TerminalInfo("GET")
+                       Harness.Click(f.btnCash) : Harness.Click(f.btnCash)
+                       csh = f.Controls.OfType(Of ctlCash).Single
+                       Keys(csh, "btn", "1234") : Harness.Click(csh.btnEnter)
+                       Assert.Equal("InCorrect Pin", csh.labCash.Text)
+                       Harness.Click(f.btnCash) : Harness.Click(f.btnCash)
+                       csh = f.Controls.OfType(Of ctlCash).Single
+                       Keys(csh, "btn", "4321") : Harness.Click(csh.btnEnter)
+                       Assert.True(csh.btnEndShift.Visible)
+                       File.AppendAllText(AppPath & "\Terminal.txt", "CashPin = 1234" & vbCrLf)
+                       TerminalInfo("GET")
                    End Sub)
     End Sub
 
@@ -94,6 +111,12 @@ Public Class OfficeTests
                        Assert.True(Harness.PrintedAfter(printed))
                        Harness.Click(voc.btnBalance)
                        Assert.Equal("25.00", voc.labVoucherBalance.Text)
+                       printed = Harness.Pdfs()
+                       Harness.Answering(Sub() Harness.Click(f.bX4), Harness.PickDates(Date.Today, Date.Today), Harness.PrintPreviewed)
+                       Assert.Matches("(?m)^\s*50001\s+700001\s+1001\s+0\s", Harness.PrintedText(printed))
+                       f.txtTicket.Text = "v5000170000100"
+                       Assert.True(inVoucherMode)
+                       f.txtTicket.Text = ""
                        voc.txtScan.Text = "v 50001"
                        Harness.Click(voc.btnCashWithdrawl)
                        Assert.Equal("Scan voucher please.", voc.labVoucherBalance.Text)
@@ -152,11 +175,14 @@ Public Class OfficeTests
                        Next
                        shown = Harness.Answering(Sub() Harness.Click(f.bX4), Harness.PickDates(day, day))
                        Assert.Contains(shown, Function(m) m.Contains("NO VOUCHERS RETURNED!"))
+                       Dim totals As New List(Of String)
                        For Each b As Button In {f.bX1, f.bX3}
                            Dim printed As Integer = Harness.Pdfs()
-                           Harness.Answering(Sub() Harness.Click(b), Harness.PickDates(day, day), Harness.PrintPreviewed)
-                           Assert.Matches("(?m)^(\s+\d+\.\d\d){5}\s*$", Harness.PrintedText(printed))
+                           Harness.Answering(Sub() Harness.Click(b), Harness.PickDates(day, day), CType([Delegate].Combine(Harness.PrintPreviewed, Harness.PrintPreviewed), Action(Of PrintPreviewDialog)))
+                           totals.Add(System.Text.RegularExpressions.Regex.Match(Harness.PrintedText(printed + 1), "(?m)^(\s+\d+\.\d\d){5}\s*$").Value.Trim)
                        Next
+                       Assert.NotEqual("", totals(0))
+                       Assert.Equal(String.Join(" ", totals(0).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)), String.Join(" ", totals(1).Split({" "c}, StringSplitOptions.RemoveEmptyEntries)))
                        shown = Harness.Answering(Sub() Harness.Click(f.bX2), False)
                        Assert.Equal(1, shown.Count)
                        For Each b As Button In {f.bX6, f.btnProgram, f.btnReg}
