@@ -842,6 +842,9 @@ Partial Public Class PrintReport
                                     ' Pay is right-aligned so that it ends at 385 within the
                                     ' block.
                                     .DrawString(R, f08, System.Drawing.Brushes.Black, u + 385 - x.Width, S1)
+                                    ' A text longer than 40 characters took a second row, so the
+                                    ' next line starts below that row.
+                                    If di.tk(tdx).rc(c).rs(d).txt.Length > 40 Then S1 += f08.Height
 
                                 Next
 
